@@ -1,0 +1,55 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GetOpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GetFolderDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents GetColorDialog As System.Windows.Forms.ColorDialog
+    Friend WithEvents GetRefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents GetListContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents GetFileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetOpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSaveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetTreeContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents GetDeleteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetRenameMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetCopyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetPasteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSelectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetWorkerOne As System.ComponentModel.BackgroundWorker
+    Friend WithEvents GetWorkerTwo As System.ComponentModel.BackgroundWorker
+    Friend WithEvents GetMainPanel As System.Windows.Forms.Panel
+    Friend WithEvents GetLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GetMainMenu As System.Windows.Forms.MenuStrip
+    Friend WithEvents GetViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetAboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetOptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetReportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetLogMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetUpdateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetExportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuSeparatorTwo As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetImportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetActionButton As System.Windows.Forms.Button
+    Friend WithEvents GetButtonLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GetButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents GetStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents GetItemListView As System.Windows.Forms.ListView
+    Friend WithEvents GetNameColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetSizeColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetDateColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetScanWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents GetListPanel As System.Windows.Forms.Panel
+    Friend WithEvents GetPreviewListView As System.Windows.Forms.ListView
+    Friend WithEvents GetTypeColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetPathColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetOwnerColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetAttributeColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetModifiedColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetAccessColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetSecurityColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetFlagColumn As System.Windows.Forms.ColumnHeader
+End Class

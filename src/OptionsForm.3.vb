@@ -1,0 +1,208 @@
+Imports App.Resources
+
+Partial Public Class OptionsForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Relabels the fields and rebuilds the GetComboBox45 choices for each GetComboBox35 index;
+    ''' indexes 3 and 4 also force GetRadioButton39 on.
+    ''' </summary>
+    Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetComboBox35.SelectedIndex = 0 Then
+            ' Trims back to two items by removing text 607 once per extra item; Remove takes only
+            ' the first match and ignores a missing one. Three items give one removal.
+            Dim i As Integer = GetComboBox45.Items.Count
+            While i > 2
+                GetComboBox45.Items.Remove(StringTable.GetText607())
+                i -= 1
+            End While
+            GetComboBox45.Enabled = True
+            ' SelectedIndex 1 requires a second item, or it throws.
+            If AppConfig.gc_number Then
+                GetComboBox45.SelectedIndex = 1
+            Else
+                GetComboBox45.SelectedIndex = 0
+            End If
+
+            GetLabel43.Text = StringTable.GetText420()
+            Text12.Text = StringTable.GetText428()
+            GetLabel42.Text = StringTable.GetText419()
+            GetLabel41.Text = StringTable.GetText426()
+        End If
+        If GetComboBox35.SelectedIndex = 1 Then
+            GetComboBox45.Enabled = False
+            GetComboBox45.Text = StringTable.GetText419()
+            GetLabel43.Text = StringTable.GetText420()
+            Text12.Text = StringTable.GetText428()
+            GetLabel42.Text = StringTable.GetText607()
+            GetLabel41.Text = StringTable.GetText608()
+        End If
+        If GetComboBox35.SelectedIndex = 2 Then
+            GetComboBox45.Enabled = False
+            If GetRadioButton39.Checked Then
+                GetComboBox45.Items.Add(StringTable.GetText607())
+                GetComboBox45.Text = StringTable.GetText607()
+                GetLabel43.Text = StringTable.GetText420()
+                Text12.Text = StringTable.GetText428()
+                GetLabel42.Text = StringTable.GetText608()
+                GetLabel41.Text = StringTable.GetText607()
+            Else
+                GetComboBox45.Text = StringTable.GetText420()
+                GetLabel43.Text = StringTable.GetText608()
+                Text12.Text = StringTable.GetText607()
+                GetLabel42.Text = StringTable.GetText419()
+                GetLabel41.Text = StringTable.GetText426()
+            End If
+            GetComboBox45.Enabled = False
+
+        End If
+        If GetComboBox35.SelectedIndex = 3 Or GetComboBox35.SelectedIndex = 4 Then
+            GetComboBox37.Visible = True
+            GetLabel36.Visible = True
+            GetRadioButton38.Checked = False
+            GetRadioButton38.Enabled = False
+            GetRadioButton39.Checked = True
+            GetComboBox45.Enabled = False
+            ' Adds text 607 only when the list is not already at three, so repeated mode changes
+            ' do not stack copies.
+            If Not GetComboBox45.Items.Count = 3 Then
+                GetComboBox45.Items.Add(StringTable.GetText607())
+            End If
+
+            GetComboBox45.Text = StringTable.GetText607()
+            GetLabel43.Text = StringTable.GetText420()
+            Text12.Text = StringTable.GetText428()
+            GetLabel42.Text = StringTable.GetText607()
+            GetLabel41.Text = StringTable.GetText608()
+        Else
+            GetComboBox37.Visible = False
+            GetLabel36.Visible = False
+            GetRadioButton38.Enabled = True
+
+        End If
+    End Sub
+
+    Private Sub OnFirstOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Acts like a radio pair but only clears the other; both can end up unchecked.
+        If GetRbSepBySection.Checked Then
+            GetRbSapByPage.Checked = False
+        End If
+    End Sub
+
+    Private Sub OnSecondOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetRbSapByPage.Checked Then
+            GetRbSepBySection.Checked = False
+        End If
+    End Sub
+
+    Private Sub OnForwardSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ApplyForwardSwap()
+    End Sub
+
+
+    Private Sub ApplyForwardSwap()
+        If Not _isLoaded Then Exit Sub
+        If GetRadioButton39.Checked Then
+            ' Each NumericUpDown must accept the incoming value within its Minimum and Maximum, or
+            ' setting Value throws.
+            Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
+            GetTzNumericUpDown.Value = GetTyNumericUpDown.Value
+            GetTyNumericUpDown.Value = d1
+        End If
+
+        If GetRadioButton39.Checked Then
+            ' Rotates four values: Tt, OLDPO, OldNum10_old, NumericUpDown18 holding 1, 2, 3, 4
+            ' become 2, 3, 4, 1.
+            Dim d4 As Double = Convert.ToDouble(GetTtNumericUpDown.Value)
+            GetTtNumericUpDown.Value = OLDPO.Value
+            OLDPO.Value = OldNum10_old.Value
+            OldNum10_old.Value = NumericUpDown18.Value
+            NumericUpDown18.Value = d4
+        End If
+
+        If GetRadioButton39.Checked And GetComboBox35.SelectedIndex = 2 Then
+            If Not GetComboBox45.Items.Count = 3 Then
+                GetComboBox45.Items.Add(StringTable.GetText607())
+            End If
+            GetComboBox45.Text = StringTable.GetText607()
+            GetLabel43.Text = StringTable.GetText420()
+            Text12.Text = StringTable.GetText428()
+            GetLabel42.Text = StringTable.GetText608()
+            GetLabel41.Text = StringTable.GetText607()
+        ElseIf GetRadioButton38.Checked And GetComboBox35.SelectedIndex = 2 Then
+            GetComboBox45.Text = StringTable.GetText420()
+            GetLabel43.Text = StringTable.GetText608()
+            Text12.Text = StringTable.GetText607()
+            GetLabel42.Text = StringTable.GetText419()
+            GetLabel41.Text = StringTable.GetText426()
+        End If
+
+    End Sub
+
+    Private Sub OnReverseSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ApplyReverseSwap()
+    End Sub
+
+    Private Sub ApplyReverseSwap()
+        If Not _isLoaded Then Exit Sub
+        If GetRadioButton38.Checked Then
+            ' Exact inverse of the forward rotation and Tz/Ty swap: 2, 3, 4, 1 returns to 1, 2, 3,
+            ' 4.
+            Dim d2 As Double = Convert.ToDouble(NumericUpDown18.Value)
+            NumericUpDown18.Value = OldNum10_old.Value
+            OldNum10_old.Value = OLDPO.Value
+            OLDPO.Value = GetTtNumericUpDown.Value
+            GetTtNumericUpDown.Value = d2
+
+            Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
+            GetTzNumericUpDown.Value = GetTyNumericUpDown.Value
+            GetTyNumericUpDown.Value = d1
+
+        End If
+    End Sub
+
+    Private Sub OnBrowseFolderClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        FolderBrowserDialog1.Description = StringTable.GetText609()
+        FolderBrowserDialog1.ShowDialog()
+        ' In Visual Basic, comparing a string with Nothing matches the empty string, so an empty
+        ' path is rejected too.
+        If FolderBrowserDialog1.SelectedPath <> StringTable.GetText36() And FolderBrowserDialog1.SelectedPath <> Nothing Then
+            GetUtTextBox.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps CHECKBOX_click_label_create the inverse of GetUuCheckBox.
+    ''' </summary>
+    Private Sub OnInvertChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetUuCheckBox.Checked Then
+            CHECKBOX_click_label_create.Checked = False
+        Else
+            CHECKBOX_click_label_create.Checked = True
+        End If
+
+    End Sub
+
+    Private Sub OnAdvancedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Checked locks out the folder box, browse button and GetUqCheckBox; unchecked re-enables
+        ' and rechecks them.
+        If CHECKBOX_click_label_create.Checked Then
+            GetUuCheckBox.Checked = False
+            GetUtTextBox.Enabled = False
+            GetUsButton.Enabled = False
+            GetUqCheckBox.Checked = False
+            GetUqCheckBox.Enabled = False
+        Else
+            GetUuCheckBox.Checked = True
+            GetUtTextBox.Enabled = True
+            GetUsButton.Enabled = True
+            GetUqCheckBox.Checked = True
+            GetUqCheckBox.Enabled = True
+        End If
+    End Sub
+
+    Private Sub CenterOnParent(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ' StartPosition is read when the form is shown, so this affects later showings.
+        Me.StartPosition = FormStartPosition.CenterParent
+    End Sub
+End Class

@@ -30,17 +30,17 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub RefreshFileList()
-        lnkAll.Text = StringTable.GetText70()
+        StatusLabel.Text = StringTable.GetText70()
         Application.DoEvents()
         ' BeginUpdate and EndUpdate pair up so the list repaints once after all rows are added.
-        lstView.BeginUpdate()
+        ItemListView.BeginUpdate()
         ' _pendingFiles must be set before this call; Nothing makes Length throw
         ' NullReferenceException.
         If _pendingFiles.Length > 0 Then
             AddMatchingFiles()
             _pendingFiles = Nothing
         End If
-        lstView.EndUpdate()
+        ItemListView.EndUpdate()
     End Sub
 
     Private Sub AddMatchingFiles()
@@ -55,11 +55,11 @@ Partial Public Class MainForm
                 Exit Sub
             End If
             Application.DoEvents()
-            lstView.Update()
-            SetItemText(lnkAll, _
-                lnkAll, _
+            ItemListView.Update()
+            SetItemText(StatusLabel, _
+                StatusLabel, _
             StringTable.GetText71() & _
-                lstView.Items.Count & _
+                ItemListView.Items.Count & _
             StringTable.GetText72() & _
                 _pendingFiles.Length & _
             StringTable.GetText73())
@@ -73,7 +73,7 @@ Partial Public Class MainForm
                 ' including the dot, so ".Docx" becomes ".do".
                 Dim strExtension As String = Mid(System.IO.Path.GetExtension(objFile), 1, 3).ToLower
                 If strExtension = StringTable.GetText75() Then
-                    SetRowValues(lstView, 0, strFileName, objFile)
+                    SetRowValues(ItemListView, 0, strFileName, objFile)
                 End If
             End If
         Next
@@ -165,28 +165,28 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ScanFolders()
-        lnkAll.Text = StringTable.GetText70()
+        StatusLabel.Text = StringTable.GetText70()
         Application.DoEvents()
         Dim strSearch As String = StringTable.GetText85()
         Dim intSearchType As Integer = 0
         Dim x As New List(Of String)
         Dim intLast As Integer = 0
         Dim intTotal As Integer = 0
-        x.Add(GetFolderDialog().SelectedPath)
+        x.Add(FolderDialog.SelectedPath)
         intTotal = 1
         ' Breadth-first walk: x is a queue that grows as subfolders are found, intLast is the next
         ' folder to read and intTotal is the count queued so far.
         Do Until intLast >= intTotal
             Application.DoEvents()
-            lstView.Update()
+            ItemListView.Update()
             Dim strDirectory As String = x(intLast)
             Try
                 _pendingFiles = GetAllFiles.CustomDirectory.GetFiles(strDirectory, strSearch.Replace(StringTable.GetText86(), StringTable.GetText87()), intSearchType)
                 If _pendingFiles.Length > 0 Then
                     ' The busy wait keeps pumping messages while the worker reads _pendingFiles,
                     ' which is cleared only once it has finished.
-                    GetWorkerOne().RunWorkerAsync()
-                    Do While GetWorkerOne().IsBusy
+                    WorkerOne.RunWorkerAsync()
+                    Do While WorkerOne.IsBusy
                         Application.DoEvents()
                     Loop
                     _pendingFiles = Nothing
@@ -230,16 +230,16 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnClearClicked(ByVal objControl As Object, ByVal e As System.EventArgs)
-        If lstView.Items.Count >= 1 Then
+        If ItemListView.Items.Count >= 1 Then
             Dim intReply As MsgBoxResult = MsgBox(StringTable.GetText88(), MsgBoxStyle.YesNo, StringTable.GetText89())
             If intReply = MsgBoxResult.Yes Then
-                lstView.Items.Clear()
+                ItemListView.Items.Clear()
             End If
         Else
             MsgBox(StringTable.GetText90(), MsgBoxStyle.OkOnly, Nothing)
         End If
         ' The count label is refreshed on every path, including a No reply.
-        FilesStatusLabel().Text = StringTable.GetText91() & CStr(lstView.Items.Count)
+        FilesStatusLabel().Text = StringTable.GetText91() & CStr(ItemListView.Items.Count)
     End Sub
 
     Private Sub OnKeyDown(ByVal objControl As Object, ByVal kk As System.Windows.Forms.KeyEventArgs)

@@ -159,47 +159,5 @@ Partial Public Class MainForm
     Friend WithEvents ColumnHeader1_Category As ColumnHeader
     Friend WithEvents ColumnHeader1_Company As ColumnHeader
     Friend WithEvents ColumnHeader1_Keywords As ColumnHeader
-    Friend WithEvents _commentColumnHeader As ColumnHeader
-    Friend WithEvents _mainSplitContainer As SplitContainer
-    Friend WithEvents _saveFileDialog As SaveFileDialog
-    Friend WithEvents _mainTableLayout As TableLayoutPanel
-    Friend WithEvents _emailsPanel As Panel
-    Friend WithEvents _navigationTableLayout As TableLayoutPanel
-    Friend WithEvents _clearEmailsButton As Button
-    Friend WithEvents _saveButton As Button
-    Friend WithEvents _settingsButton As Button
-    Friend WithEvents _savePanel As Panel
-    Friend WithEvents _hideSaveButton As Button
-    Friend WithEvents _cancelSaveButton As Button
-    Friend WithEvents _saveEmailsButton As Button
-    Friend WithEvents _label9 As Label
-    Friend WithEvents _tdvRadio As RadioButton
-    Friend WithEvents _panel14 As Panel
-    Friend WithEvents _csvRadio As RadioButton
-    Friend WithEvents _panel15 As Panel
-    Friend WithEvents _panel16 As Panel
-    Friend WithEvents _panel17 As Panel
-    Friend WithEvents _secondTableLayout As TableLayoutPanel
-    Friend WithEvents _clearFilesButton As Button
-    Friend WithEvents _addFolderButton As Button
-    Friend WithEvents _addFilesButton As Button
-    Friend WithEvents _clearSelectedFilesButton As Button
-    Friend WithEvents _filesPanel As Panel
-    Friend WithEvents _processingPanel As Panel
-    Friend WithEvents _panel10 As Panel
-    Friend WithEvents _button4 As Button
-    Friend WithEvents _panel68 As Panel
-    Friend WithEvents _panel69 As Panel
-    Friend WithEvents _panel70 As Panel
-    Friend WithEvents _panel71 As Panel
-    Friend WithEvents _label7 As Label
-    Friend WithEvents _label8 As Label
-    Friend WithEvents _processStatusLabel As Label
-    Friend WithEvents _filterButton As Button
-    Friend WithEvents _statusStrip As StatusStrip
-    Friend WithEvents _filesStatusLabel As ToolStripStatusLabel
-    Friend WithEvents _statusLabel6 As ToolStripStatusLabel
-    Friend WithEvents _filteredEmailsLabel As ToolStripStatusLabel
-    Friend WithEvents _emailsTextBox As RichTextBox
 
 End Class

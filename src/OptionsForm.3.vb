@@ -18,7 +18,7 @@ Partial Public Class OptionsForm
             End While
             GetComboBox45.Enabled = True
             ' SelectedIndex 1 requires a second item, or it throws.
-            If AppConfig.gc_number Then
+            If AppConfig.UseSecondUnit Then
                 GetComboBox45.SelectedIndex = 1
             Else
                 GetComboBox45.SelectedIndex = 0

@@ -217,7 +217,7 @@ Partial Public Class MainForm
         Loop
     End Sub
 
-    Private Sub OnScanWork(ByVal objControl As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub OnScanWork(ByVal objControl As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles WorkerOne.DoWork
         ' On Background Thread
         AddMatchingFiles()
     End Sub
@@ -229,7 +229,7 @@ Partial Public Class MainForm
     Private Sub OnIdle(ByVal objControl As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub OnClearClicked(ByVal objControl As Object, ByVal e As System.EventArgs)
+    Private Sub OnClearClicked(ByVal objControl As Object, ByVal e As System.EventArgs) Handles ClearFilesButton.Click
         If ItemListView.Items.Count >= 1 Then
             Dim intReply As MsgBoxResult = MsgBox(StringTable.GetText88(), MsgBoxStyle.YesNo, StringTable.GetText89())
             If intReply = MsgBoxResult.Yes Then
@@ -242,7 +242,7 @@ Partial Public Class MainForm
         FilesStatusLabel().Text = StringTable.GetText91() & CStr(ItemListView.Items.Count)
     End Sub
 
-    Private Sub OnKeyDown(ByVal objControl As Object, ByVal kk As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnKeyDown(ByVal objControl As Object, ByVal kk As System.Windows.Forms.KeyEventArgs) Handles ItemListView.KeyDown
         Dim strKey As String = kk.KeyCode.ToString
         If strKey = StringTable.GetText92() Then
             ' When StopKeyPress is set the key is ignored.
@@ -251,6 +251,31 @@ Partial Public Class MainForm
                 ClearSelectedFilesButton().PerformClick()
             End If
         End If
+    End Sub
+
+    Private Sub OnAddFilesClicked(ByVal objControl As Object, ByVal e As System.EventArgs) Handles AddFilesButton.Click
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            _pendingFiles = OpenFileDialog.FileNames
+            RefreshFileList()
+        End If
+    End Sub
+
+    Private Sub OnAddFolderClicked(ByVal objControl As Object, ByVal e As System.EventArgs) Handles AddFolderButton.Click
+        If FolderDialog.ShowDialog() = DialogResult.OK Then
+            ScanFolders()
+        End If
+    End Sub
+
+    Private Sub OnClearSelectedClicked(ByVal objControl As Object, ByVal e As System.EventArgs) Handles ClearSelectedFilesButton.Click
+        Do While ItemListView.SelectedItems.Count > 0
+            ItemListView.SelectedItems(0).Remove()
+        Loop
+        FilesStatusLabel().Text = StringTable.GetText91() & CStr(ItemListView.Items.Count)
+    End Sub
+
+    Private Sub OnSettingsClicked(ByVal objControl As Object, ByVal e As System.EventArgs) Handles SettingsButton.Click
+        ppptModuls = New OptionsForm()
+        ppptModuls.ShowDialog(Me)
     End Sub
 
     Public Sub LoadFontFamilies(ByVal objMenu As System.Windows.Forms.ToolStripComboBox)

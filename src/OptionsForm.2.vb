@@ -271,7 +271,7 @@ Partial Public Class OptionsForm
     ''' Only the cancel flag is written here. AppConfig changes already made by the CheckedChanged
     ''' handlers stay in place.
     ''' </summary>
-    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _secondButton.Click
         AppConfig.Cancelled = True
         Close()
     End Sub
@@ -280,7 +280,7 @@ Partial Public Class OptionsForm
     ''' Cancelled is cleared before validation. An early Return leaves the dialog open with
     ''' Cancelled already False and any earlier page values already written.
     ''' </summary>
-    Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _firstButton.Click
         AppConfig.Cancelled = False
 
         ' If neither radio is checked, the saved mode flags are left as they were. The check below
@@ -514,7 +514,7 @@ Partial Public Class OptionsForm
     ''' sizes, e.g. Letter gives 8.5 × 11 and A4 gives 8.27 × 11.69. An index above 17 or -1 leaves
     ''' both boxes unchanged.
     ''' </summary>
-    Private Sub PaperSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PaperSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _pageTypeComboBox.SelectedIndexChanged
 
         _pageCounter = GetComboBox25().SelectedIndex
 
@@ -633,7 +633,7 @@ Partial Public Class OptionsForm
     ''' Unchecking a category hides and unticks its header/footer boxes and clears their AppConfig
     ''' flags at once. Cancel does not restore those flags.
     ''' </summary>
-    Private Sub ImagesCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImagesCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox1.CheckedChanged
         If GetCheckBox1().Checked = True Then
             GetChkRmvHeaderImage().Visible = True
             GetChkRmvFooterImg().Visible = True
@@ -650,7 +650,7 @@ Partial Public Class OptionsForm
     ''' <summary>
     ''' Same rule as for images, applied to the text boxes and flags.
     ''' </summary>
-    Private Sub TextCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox2.CheckedChanged
         If GetCheckBox2().Checked = True Then
             GetChkRmvHeaderText().Visible = True
             GetChkRmvFooterTxt().Visible = True
@@ -667,7 +667,7 @@ Partial Public Class OptionsForm
     ''' <summary>
     ''' Same rule as for images, applied to the drawing-object boxes and flags.
     ''' </summary>
-    Private Sub DrawingObjectsCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DrawingObjectsCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox3.CheckedChanged
         If GetCheckBox3().Checked = True Then
             GetChkRmvHeaderDrObj().Visible = True
             GetChkRmvFooterDrObj().Visible = True
@@ -685,7 +685,7 @@ Partial Public Class OptionsForm
     ''' Same rule as for images, applied to CheckBox28/CheckBox29 and the header/footer "other"
     ''' flags.
     ''' </summary>
-    Private Sub OtherCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OtherCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _extraOptionCheck4.CheckedChanged
         If GetCheckBox05().Checked = True Then
             GetCheckBox28().Visible = True
             GetCheckBox29().Visible = True

@@ -7,7 +7,7 @@ Partial Public Class OptionsForm
     ''' Relabels the fields and rebuilds the GetComboBox45 choices for each GetComboBox35 index;
     ''' indexes 3 and 4 also force GetRadioButton39 on.
     ''' </summary>
-    Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _multiplePagesComboBox.SelectedIndexChanged
         If GetComboBox35.SelectedIndex = 0 Then
             ' Trims back to two items by removing text 607 once per extra item; Remove takes only
             ' the first match and ignores a missing one. Three items give one removal.
@@ -82,20 +82,20 @@ Partial Public Class OptionsForm
         End If
     End Sub
 
-    Private Sub OnFirstOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFirstOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _rbSepBySection.CheckedChanged
         ' Acts like a radio pair but only clears the other; both can end up unchecked.
         If GetRbSepBySection.Checked Then
             GetRbSapByPage.Checked = False
         End If
     End Sub
 
-    Private Sub OnSecondOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSecondOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _rbSapByPage.CheckedChanged
         If GetRbSapByPage.Checked Then
             GetRbSepBySection.Checked = False
         End If
     End Sub
 
-    Private Sub OnForwardSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnForwardSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _landscapeRadio.CheckedChanged
         ApplyForwardSwap()
     End Sub
 
@@ -139,7 +139,7 @@ Partial Public Class OptionsForm
 
     End Sub
 
-    Private Sub OnReverseSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReverseSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _portraitRadio.CheckedChanged
         ApplyReverseSwap()
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class OptionsForm
         End If
     End Sub
 
-    Private Sub OnBrowseFolderClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnBrowseFolderClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _targetFolderButton.Click
         FolderBrowserDialog1.Description = StringTable.GetText609()
         FolderBrowserDialog1.ShowDialog()
         ' In Visual Basic, comparing a string with Nothing matches the empty string, so an empty
@@ -174,7 +174,7 @@ Partial Public Class OptionsForm
     ''' <summary>
     ''' Keeps CHECKBOX_click_label_create the inverse of GetUuCheckBox.
     ''' </summary>
-    Private Sub OnInvertChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnInvertChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _targetFolderCheck.CheckedChanged
         If GetUuCheckBox.Checked Then
             CHECKBOX_click_label_create.Checked = False
         Else
@@ -183,7 +183,7 @@ Partial Public Class OptionsForm
 
     End Sub
 
-    Private Sub OnAdvancedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAdvancedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _sameFolderCheck.CheckedChanged
         ' Checked locks out the folder box, browse button and GetUqCheckBox; unchecked re-enables
         ' and rechecks them.
         If CHECKBOX_click_label_create.Checked Then

@@ -4,7 +4,7 @@ Partial Public Class OptionsForm
     Inherits Form
 
     <DebuggerStepThrough()>
-    Private Sub InitializeComponent() Handles MyBase.Load, Me.FormClosing
+    Private Sub InitializeComponent()
         SetTableLayoutPanel01(New TableLayoutPanel())
         SetUdTableLayoutPanel(New TableLayoutPanel())
         SetUeButton(New Button())

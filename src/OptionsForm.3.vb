@@ -103,6 +103,9 @@ Partial Public Class OptionsForm
     Private Sub ApplyForwardSwap()
         If Not _isLoaded Then Exit Sub
         If GetRadioButton39.Checked Then
+            ' Mono's NumericUpDown can keep a stale Value after code sets Text: take it from the Text shown.
+            GetTzNumericUpDown.Value = Convert.ToDecimal(GetTzNumericUpDown.Text)
+            GetTyNumericUpDown.Value = Convert.ToDecimal(GetTyNumericUpDown.Text)
             ' Each NumericUpDown must accept the incoming value within its Minimum and Maximum, or
             ' setting Value throws.
             Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
@@ -154,6 +157,9 @@ Partial Public Class OptionsForm
             OLDPO.Value = GetTtNumericUpDown.Value
             GetTtNumericUpDown.Value = d2
 
+            ' Mono's NumericUpDown can keep a stale Value after code sets Text: take it from the Text shown.
+            GetTzNumericUpDown.Value = Convert.ToDecimal(GetTzNumericUpDown.Text)
+            GetTyNumericUpDown.Value = Convert.ToDecimal(GetTyNumericUpDown.Text)
             Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
             GetTzNumericUpDown.Value = GetTyNumericUpDown.Value
             GetTyNumericUpDown.Value = d1

@@ -160,6 +160,28 @@ Public Class OptionsFormTests
     End Sub
 
     <Fact>
+    Public Sub LandscapeAndPortraitTurnThePageSizeTheBoxesShow()
+        SetMargins(1, 2, 3, 4)
+        AppConfig.PageHeight = 11
+        AppConfig.PageWidth = 8.5
+        Open(2)
+        _dialog.GetComboBox25().SelectedIndex = 1
+        _dialog.GetRadioButton39().Checked = True
+        Assert.Equal({17D, 11D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
+        _dialog.Dispose()
+        AppConfig.PaperSizeIndex = 3
+        AppConfig.PageHeight = 8.5
+        AppConfig.PageWidth = 14
+        AppConfig.Portrait = False
+        AppConfig.Landscape = True
+        Open(2)
+        _dialog.GetRadioButton38().Checked = True
+        Assert.Equal({8.5D, 14D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
+        ClickOk()
+        Assert.Equal({8.5, 14.0}, {AppConfig.PageWidth, AppConfig.PageHeight})
+    End Sub
+
+    <Fact>
     Public Sub MultiplePagesModesRelabelTheMarginsAndModeZeroAfterModeThreeLeavesTwoGutterPositions()
         SetMargins(1, 2, 3, 4)
         Open(2)

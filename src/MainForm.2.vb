@@ -34,6 +34,7 @@ Partial Public Class MainForm
         Application.DoEvents()
         ' BeginUpdate and EndUpdate pair up so the list repaints once after all rows are added.
         ItemListView.BeginUpdate()
+        _cancelRequested = False
         ' _pendingFiles must be set before this call; Nothing makes Length throw
         ' NullReferenceException.
         If _pendingFiles.Length > 0 Then
@@ -46,16 +47,14 @@ Partial Public Class MainForm
     Private Sub AddMatchingFiles()
         ' An error on one file skips that statement and carries on instead of ending the run.
         On Error Resume Next
-        ' Resetting here discards any cancel set before this call, so only a cancel made during
-        ' the loop stops it.
-        _cancelRequested = False
         Dim i As Integer
         For i = 0 To _pendingFiles.Length - 1
             If _cancelRequested = True Then
                 Exit Sub
             End If
             Application.DoEvents()
-            ItemListView.Update()
+            ' Runs on the scan worker too, so the list is updated on the form's thread.
+            Me.Invoke(New MethodInvoker(AddressOf ItemListView.Update))
             SetItemText(StatusLabel, _
                 StatusLabel, _
             StringTable.GetText71() & _
@@ -165,6 +164,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ScanFolders()
+        _cancelRequested = False
         StatusLabel.Text = StringTable.GetText70()
         Application.DoEvents()
         Dim strSearch As String = StringTable.GetText85()

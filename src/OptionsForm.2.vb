@@ -204,6 +204,9 @@ Partial Public Class OptionsForm
             If AppConfig.OptionFlag2 = True Then
                 GetSecondFlagCheckBox().Checked = True
             End If
+            If AppConfig.OptionFlag3 = True Then
+                GetUcCheckBox().Checked = True
+            End If
             GetUaNumericUpDown().Text = AppConfig.ExtraValue1.ToString
             GetUbNumericUpDown().Text = AppConfig.ExtraValue2.ToString
 
@@ -611,7 +614,7 @@ Partial Public Class OptionsForm
             Case 17 'Folio
 
                 GetTzNumericUpDown().Text = 8.5
-                GetTyNumericUpDown().Text = 11
+                GetTyNumericUpDown().Text = 13
 
         End Select
 

@@ -40,7 +40,9 @@ Partial Public Class OptionsForm
         If GetComboBox35.SelectedIndex = 2 Then
             GetComboBox45.Enabled = False
             If GetRadioButton39.Checked Then
-                GetComboBox45.Items.Add(StringTable.GetText607())
+                If Not GetComboBox45.Items.Count = 3 Then
+                    GetComboBox45.Items.Add(StringTable.GetText607())
+                End If
                 GetComboBox45.Text = StringTable.GetText607()
                 GetLabel43.Text = StringTable.GetText420()
                 Text12.Text = StringTable.GetText428()

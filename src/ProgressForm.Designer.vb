@@ -80,7 +80,7 @@ Partial Class ProgressForm
         Me.Name = StringTable.GetText613()
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
         Me.Text = StringTable.GetText614()
         Me.TopMost = True
         Me.ProgressPanel.ResumeLayout(False)

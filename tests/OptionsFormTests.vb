@@ -131,19 +131,20 @@ Public Class OptionsFormTests
     <Fact>
     Public Sub PageSetupPageLoadsTheMarginsFillsThePaperSizeAndStoresThem()
         SetMargins(1, 2, 3, 4)
+        AppConfig.OptionFlag3 = True
         Open(2)
         Assert.Equal({1D, 2D, 3D, 4D}, Margins())
         Assert.Equal({8.5D, 11D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
-        _dialog.GetComboBox25().SelectedIndex = 6
+        _dialog.GetComboBox25().SelectedIndex = 17
         _dialog.GetTvNumericUpDown().Value = 1.5D
         _dialog.GetComboBox21().SelectedIndex = 2
         _dialog.GetComboBox49().SelectedIndex = 1
         _dialog.GetTaCheckBox().Checked = True
         ClickOk()
         Assert.Equal({1.0, 2.0, 1.5, 4.0, 0.5}, {AppConfig.PageValue1, AppConfig.PageValue2, AppConfig.PageValue3, AppConfig.PageValue4, AppConfig.PageValue5})
-        Assert.Equal({8.27, 11.69}, {AppConfig.PageWidth, AppConfig.PageHeight})
-        Assert.Equal({6, 2, 1}, {AppConfig.PaperSizeIndex, AppConfig.Selection3, AppConfig.Selection5})
-        Assert.True(AppConfig.Portrait AndAlso AppConfig.OptionFlag1)
+        Assert.Equal({8.5, 13.0}, {AppConfig.PageWidth, AppConfig.PageHeight})
+        Assert.Equal({17, 2, 1}, {AppConfig.PaperSizeIndex, AppConfig.Selection3, AppConfig.Selection5})
+        Assert.True(AppConfig.Portrait AndAlso AppConfig.OptionFlag1 AndAlso AppConfig.OptionFlag3)
     End Sub
 
     <Fact>

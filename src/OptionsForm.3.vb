@@ -105,9 +105,7 @@ Partial Public Class OptionsForm
     Private Sub ApplyForwardSwap()
         If Not _isLoaded Then Exit Sub
         If GetRadioButton39.Checked Then
-            ' Mono's NumericUpDown can keep a stale Value after code sets Text: take it from the Text shown.
-            GetTzNumericUpDown.Value = Convert.ToDecimal(GetTzNumericUpDown.Text)
-            GetTyNumericUpDown.Value = Convert.ToDecimal(GetTyNumericUpDown.Text)
+            TakePageSizeFromText()
             ' Each NumericUpDown must accept the incoming value within its Minimum and Maximum, or
             ' setting Value throws.
             Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
@@ -144,6 +142,15 @@ Partial Public Class OptionsForm
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's NumericUpDown can keep a stale Value after code sets Text, so the page size is taken
+    ''' from the Text shown before a swap reads it.
+    ''' </summary>
+    Private Sub TakePageSizeFromText()
+        GetTzNumericUpDown.Value = Convert.ToDecimal(GetTzNumericUpDown.Text)
+        GetTyNumericUpDown.Value = Convert.ToDecimal(GetTyNumericUpDown.Text)
+    End Sub
+
     Private Sub OnReverseSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _portraitRadio.CheckedChanged
         ApplyReverseSwap()
     End Sub
@@ -159,9 +166,7 @@ Partial Public Class OptionsForm
             OLDPO.Value = GetTtNumericUpDown.Value
             GetTtNumericUpDown.Value = d2
 
-            ' Mono's NumericUpDown can keep a stale Value after code sets Text: take it from the Text shown.
-            GetTzNumericUpDown.Value = Convert.ToDecimal(GetTzNumericUpDown.Text)
-            GetTyNumericUpDown.Value = Convert.ToDecimal(GetTyNumericUpDown.Text)
+            TakePageSizeFromText()
             Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
             GetTzNumericUpDown.Value = GetTyNumericUpDown.Value
             GetTyNumericUpDown.Value = d1

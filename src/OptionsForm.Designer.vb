@@ -132,6 +132,15 @@ Partial Class OptionsForm
     Friend WithEvents _checkPanel As Panel
     Friend WithEvents _chkStartConversion As CheckBox
     Friend WithEvents _chkMergeWithBreak As CheckBox
+    Private WithEvents _topNumeric As NumericUpDown
+    Private WithEvents _gutterNumeric As NumericUpDown
+    Private WithEvents _leftNumeric As NumericUpDown
+    Private WithEvents _rightNumeric As NumericUpDown
+    Private WithEvents _bottomNumeric As NumericUpDown
+    Private WithEvents _heightNumeric As NumericUpDown
+    Private WithEvents _widthNumeric As NumericUpDown
+    Private WithEvents _headerNumeric As NumericUpDown
+    Private WithEvents _footerNumeric As NumericUpDown
     Private _isLoaded As Boolean
     Private _pageCounter As Integer
 End Class

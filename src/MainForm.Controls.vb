@@ -1,6 +1,56 @@
-Partial Class MainForm
+Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Declaring controls WithEvents lets Handles clauses attach to them, and assigning a new
+    ''' control to a field moves those handlers to the new one.
+    ''' </summary>
+    Friend WithEvents CommentColumnHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents MainSplitContainer As System.Windows.Forms.SplitContainer
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents MainTableLayout As TableLayoutPanel
+    Friend WithEvents EmailsPanel As Panel
+    Friend WithEvents NavigationTableLayout As TableLayoutPanel
+    ''' <summary>
+    ''' Private controls cannot be reached from other classes in the assembly, unlike the Friend
+    ''' ones.
+    ''' </summary>
+    Private WithEvents ClearEmailsButton As Button
+    Private WithEvents SaveButton As Button
+    Private WithEvents SettingsButton As Button
+    Friend WithEvents SavePanel As Panel
+    Private WithEvents HideSaveButton As Button
+    Friend WithEvents CancelSaveButton As Button
+    Friend WithEvents SaveEmailsButton As Button
+    Friend WithEvents Label9 As Label
+    Private WithEvents TdvRadio As RadioButton
+    Friend WithEvents Panel14 As Panel
+    Private WithEvents CsvRadio As RadioButton
+    Friend WithEvents Panel15 As Panel
+    Friend WithEvents Panel16 As Panel
+    Friend WithEvents Panel17 As Panel
+    Friend WithEvents SecondTableLayout As TableLayoutPanel
+    Private WithEvents ClearFilesButton As Button
+    Private WithEvents AddFolderButton As Button
+    Private WithEvents AddFilesButton As Button
+    Private WithEvents ClearSelectedFilesButton As Button
+    Friend WithEvents FilesPanel As Panel
+    Friend WithEvents ProcessingPanel As Panel
+    Friend WithEvents Panel10 As Panel
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Panel68 As Panel
+    Friend WithEvents Panel69 As Panel
+    Friend WithEvents Panel70 As Panel
+    Friend WithEvents Panel71 As Panel
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents ProcessStatusLabel As Label
+    Private WithEvents FilterButton As Button
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents FilesStatusLabel As ToolStripStatusLabel
+    Friend WithEvents StatusLabel6 As ToolStripStatusLabel
+    Friend WithEvents FilteredEmailsLabel As ToolStripStatusLabel
+    Friend WithEvents EmailsTextBox As RichTextBox
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents FolderDialog As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents ColorDialog As System.Windows.Forms.ColorDialog
@@ -52,4 +102,20 @@ Partial Class MainForm
     Friend WithEvents AccessColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents SecurityColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents FlagColumn As System.Windows.Forms.ColumnHeader
+
+    ''' <summary>
+    ''' Callback shape for a running count plus the address just found and a first address; a
+    ''' matching method must take these four parameters in this order.
+    ''' </summary>
+    Public Delegate Sub SetRowValuesHandler(ByVal sender As Object, currentCount As Integer, emailFound As String, firstEmail As String)
+    ''' <summary>
+    ''' Every detail field, year included, is a String, so no numeric conversion happens at this
+    ''' boundary.
+    ''' </summary>
+    Public Delegate Sub SetRowValuesFullHandler(ByVal sender As Object, currentCount As Integer, emailFoundITC As String,
+                                           firstName As String, lastName As String,
+                                           title As String, companyName As String,
+                                           year As String, profile As String,
+                                           area As String, email As String)
+    Public Delegate Sub SetItemTextHandler(ByVal sender As Object, sigSender As Object, source As String)
 End Class

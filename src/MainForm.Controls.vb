@@ -104,18 +104,17 @@ Partial Public Class MainForm
     Friend WithEvents FlagColumn As System.Windows.Forms.ColumnHeader
 
     ''' <summary>
-    ''' Callback shape for a running count plus the address just found and a first address; a
-    ''' matching method must take these four parameters in this order.
+    ''' Callback shape of SetRowValues: the list, the image index, the file name and the full path;
+    ''' a matching method must take these four parameters in this order.
     ''' </summary>
-    Public Delegate Sub SetRowValuesHandler(ByVal sender As Object, currentCount As Integer, emailFound As String, firstEmail As String)
+    Public Delegate Sub SetRowValuesHandler(ByVal sender As Object, imageIndex As Integer, fileName As String, path As String)
     ''' <summary>
-    ''' Every detail field, year included, is a String, so no numeric conversion happens at this
-    ''' boundary.
+    ''' Every detail field is a String, so no numeric conversion happens at this boundary.
     ''' </summary>
-    Public Delegate Sub SetRowValuesFullHandler(ByVal sender As Object, currentCount As Integer, emailFoundITC As String,
-                                           firstName As String, lastName As String,
-                                           title As String, companyName As String,
-                                           year As String, profile As String,
-                                           area As String, email As String)
-    Public Delegate Sub SetItemTextHandler(ByVal sender As Object, sigSender As Object, source As String)
+    Public Delegate Sub SetRowValuesFullHandler(ByVal sender As Object, imageIndex As Integer, file As String,
+                                           status As String, description As String,
+                                           explanation As String, revision As String,
+                                           [date] As String, purpose As String,
+                                           reason As String, section As String)
+    Public Delegate Sub SetItemTextHandler(ByVal sender As Object, target As Object, text As String)
 End Class

@@ -63,37 +63,37 @@ Partial Public Class MainForm
                 _pendingFiles.Length & _
             StringTable.GetText73())
             ' Split up file name
-            Dim objFile As String = _pendingFiles(i)
-            Dim strFileName As String = System.IO.Path.GetFileName(objFile)
+            Dim strPath As String = _pendingFiles(i)
+            Dim strFileName As String = System.IO.Path.GetFileName(strPath)
             Dim strValue As String = Mid(strFileName, 1, 2)
             ' Names whose first two characters match this value are skipped.
             If Not strValue = StringTable.GetText74() Then
                 ' Only the first three characters of the extension are compared, lower-cased and
                 ' including the dot, so ".Docx" becomes ".do".
-                Dim strExtension As String = Mid(System.IO.Path.GetExtension(objFile), 1, 3).ToLower
+                Dim strExtension As String = Mid(System.IO.Path.GetExtension(strPath), 1, 3).ToLower
                 If strExtension = StringTable.GetText75() Then
-                    SetRowValues(ItemListView, 0, strFileName, objFile)
+                    SetRowValues(ItemListView, 0, strFileName, strPath)
                 End If
             End If
         Next
     End Sub
 
-    Private Sub SetRowValues(ByVal objControl As Object, ByVal intFirst As Integer, ByVal strFile As String, ByVal strExtension As String)
+    Private Sub SetRowValues(ByVal objControl As Object, ByVal intImageIndex As Integer, ByVal strFileName As String, ByVal strPath As String)
         ' When the property read first is true, the same call is repeated through Me.Invoke with
         ' identical arguments, so the body runs on the form's thread.
         If CallByName(objControl, StringTable.GetText76(), CallType.Get) Then
-            Me.Invoke(New SetRowValuesHandler(AddressOf SetRowValues), objControl, intFirst, strFile, strExtension)
+            Me.Invoke(New SetRowValuesHandler(AddressOf SetRowValues), objControl, intImageIndex, strFileName, strPath)
 
         Else
-            ' strExtension here carries the full path from AddMatchingFiles; the add and the three
-            ' follow-up calls run only when this lookup on it returns False.
-            If CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText78(), CallType.Get, strExtension) = False Then
-                CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText79(), CallType.Method, strExtension, strFile, intFirst)
+            ' The full path is the item's key; the add and the three follow-up calls run only when no
+            ' item has that key yet.
+            If CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText78(), CallType.Get, strPath) = False Then
+                CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText79(), CallType.Method, strPath, strFileName, intImageIndex)
                 ' Each of these calls targets the entry at index count - 1, the one just added, so
                 ' the add must run first and nothing may be added in between.
                 CallByName(CallByName(CallByName(objControl, StringTable.GetText80(), CallType.Get, _
                     CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText81(), CallType.Get) - 1), _
-                    StringTable.GetText82(), CallType.Get), StringTable.GetText83(), CallType.Method, strExtension)
+                    StringTable.GetText82(), CallType.Get), StringTable.GetText83(), CallType.Method, strPath)
                 CallByName(CallByName(CallByName(objControl, StringTable.GetText80(), CallType.Get, _
                     CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText81(), CallType.Get) - 1), _
                     StringTable.GetText82(), CallType.Get), StringTable.GetText83(), CallType.Method, StringTable.GetText36())
@@ -107,9 +107,9 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SetRowValuesFull(ByVal objControl As Object, ByVal intFirst As Integer, ByVal strFile As String, ByVal strStatus As String, ByVal strDescriptionX As String, ByVal strExplanation As String, ByVal strRevision As String, ByVal strDate As String, ByVal strPurpose As String, ByVal strReason As String, ByVal strSection As String)
+    Private Sub SetRowValuesFull(ByVal objControl As Object, ByVal intImageIndex As Integer, ByVal strFile As String, ByVal strStatus As String, ByVal strDescription As String, ByVal strExplanation As String, ByVal strRevision As String, ByVal strDate As String, ByVal strPurpose As String, ByVal strReason As String, ByVal strSection As String)
         If CallByName(objControl, StringTable.GetText76(), CallType.Get) Then
-            Me.Invoke(New SetRowValuesFullHandler(AddressOf SetRowValuesFull), objControl, intFirst, strFile, strStatus, strDescriptionX, strExplanation, strRevision, strDate, strPurpose, strReason, strSection)
+            Me.Invoke(New SetRowValuesFullHandler(AddressOf SetRowValuesFull), objControl, intImageIndex, strFile, strStatus, strDescription, strExplanation, strRevision, strDate, strPurpose, strReason, strSection)
 
         Else
 
@@ -117,7 +117,7 @@ Partial Public Class MainForm
             strFile = strFile.Remove(0, 1)
             ' Every call below writes to the entry at index count - 1, so this add has to come
             ' first.
-            CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText79(), CallType.Method, strFile, strFile, intFirst)
+            CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText79(), CallType.Method, strFile, strFile, intImageIndex)
 
             CallByName(CallByName(CallByName(objControl, StringTable.GetText80(), CallType.Get, _
                 CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText81(), CallType.Get) - 1), _
@@ -125,7 +125,7 @@ Partial Public Class MainForm
 
             CallByName(CallByName(CallByName(objControl, StringTable.GetText80(), CallType.Get, _
                 CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText81(), CallType.Get) - 1), _
-                StringTable.GetText82(), CallType.Get), StringTable.GetText83(), CallType.Method, strDescriptionX)
+                StringTable.GetText82(), CallType.Get), StringTable.GetText83(), CallType.Method, strDescription)
 
             CallByName(CallByName(CallByName(objControl, StringTable.GetText80(), CallType.Get, _
                 CallByName(CallByName(objControl, StringTable.GetText77(), CallType.Get), StringTable.GetText81(), CallType.Get) - 1), _
@@ -154,12 +154,12 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SetItemText(ByVal objControl As Object, ByVal objControl1 As Object, ByVal strText As String)
+    Private Sub SetItemText(ByVal objControl As Object, ByVal objTarget As Object, ByVal strText As String)
         If CallByName(objControl, StringTable.GetText76(), CallType.Get) Then
-            Me.Invoke(New SetItemTextHandler(AddressOf SetItemText), objControl, objControl1, strText)
+            Me.Invoke(New SetItemTextHandler(AddressOf SetItemText), objControl, objTarget, strText)
 
         Else
-            CallByName(objControl1, StringTable.GetText84(), CallType.Let, strText)
+            CallByName(objTarget, StringTable.GetText84(), CallType.Let, strText)
         End If
     End Sub
 
@@ -168,18 +168,18 @@ Partial Public Class MainForm
         StatusLabel.Text = StringTable.GetText70()
         Application.DoEvents()
         Dim strSearch As String = StringTable.GetText85()
-        Dim intSearchType As Integer = 0
-        Dim x As New List(Of String)
+        Dim intSearchType As Integer = System.IO.SearchOption.TopDirectoryOnly
+        Dim folders As New List(Of String)
         Dim intLast As Integer = 0
         Dim intTotal As Integer = 0
-        x.Add(FolderDialog.SelectedPath)
+        folders.Add(FolderDialog.SelectedPath)
         intTotal = 1
-        ' Breadth-first walk: x is a queue that grows as subfolders are found, intLast is the next
-        ' folder to read and intTotal is the count queued so far.
+        ' Breadth-first walk: folders is a queue that grows as subfolders are found, intLast is the
+        ' next folder to read and intTotal is the count queued so far.
         Do Until intLast >= intTotal
             Application.DoEvents()
             ItemListView.Update()
-            Dim strDirectory As String = x(intLast)
+            Dim strDirectory As String = folders(intLast)
             Try
                 _pendingFiles = GetAllFiles.CustomDirectory.GetFiles(strDirectory, strSearch.Replace(StringTable.GetText86(), StringTable.GetText87()), intSearchType)
                 If _pendingFiles.Length > 0 Then
@@ -206,7 +206,7 @@ Partial Public Class MainForm
                 _pendingFiles = System.IO.Directory.GetDirectories(strDirectory)
                 If _pendingFiles.Length > 0 Then
                     intTotal += _pendingFiles.Length
-                    x.AddRange(_pendingFiles)
+                    folders.AddRange(_pendingFiles)
                 End If
                 _pendingFiles = Nothing
             Catch ex As Exception
@@ -242,8 +242,8 @@ Partial Public Class MainForm
         FilesStatusLabel().Text = StringTable.GetText91() & CStr(ItemListView.Items.Count)
     End Sub
 
-    Private Sub OnKeyDown(ByVal objControl As Object, ByVal kk As System.Windows.Forms.KeyEventArgs) Handles ItemListView.KeyDown
-        Dim strKey As String = kk.KeyCode.ToString
+    Private Sub OnKeyDown(ByVal objControl As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ItemListView.KeyDown
+        Dim strKey As String = e.KeyCode.ToString
         If strKey = StringTable.GetText92() Then
             ' When StopKeyPress is set the key is ignored.
             If AppSettings.StopKeyPress Then
@@ -274,8 +274,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnSettingsClicked(ByVal objControl As Object, ByVal e As System.EventArgs) Handles SettingsButton.Click
-        ppptModuls = New OptionsForm()
-        ppptModuls.ShowDialog(Me)
+        _optionsForm = New OptionsForm()
+        _optionsForm.ShowDialog(Me)
     End Sub
 
     Public Sub LoadFontFamilies(ByVal objMenu As System.Windows.Forms.ToolStripComboBox)

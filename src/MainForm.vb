@@ -45,7 +45,7 @@ Partial Public Class MainForm
     Private _elapsed As TimeSpan
     Private _elapsedText As String
 
-    Dim ppptModuls As OptionsForm
+    Private _optionsForm As OptionsForm
     ''' <summary>
     ''' Nothing until assigned, so code must check for Nothing before reading Length or looping over
     ''' it.

@@ -17,18 +17,18 @@ Partial Class OptionsForm
         _fourthLayout = value
     End Sub
 
-    Friend Function GetUeButton() As Button
-        Return _firstButton
+    Friend Function GetOkButton() As Button
+        Return _okButton
     End Function
-    Friend Sub SetUeButton(ByVal value As Button)
-        _firstButton = value
+    Friend Sub SetOkButton(ByVal value As Button)
+        _okButton = value
     End Sub
 
-    Friend Function GetUfButton() As Button
-        Return _secondButton
+    Friend Function GetCancelButton() As Button
+        Return _cancelButton
     End Function
-    Friend Sub SetUfButton(ByVal value As Button)
-        _secondButton = value
+    Friend Sub SetCancelButton(ByVal value As Button)
+        _cancelButton = value
     End Sub
 
     Friend Function GetTabControl02() As TabControl
@@ -39,10 +39,10 @@ Partial Class OptionsForm
     End Sub
 
     Friend Function GetTabPage03() As TabPage
-        Return _generalTab
+        Return _trackChangesTabPage
     End Function
     Friend Sub SetTabPage03(ByVal value As TabPage)
-        _generalTab = value
+        _trackChangesTabPage = value
     End Sub
 
     Friend Function GetPanel2() As Panel
@@ -59,25 +59,25 @@ Partial Class OptionsForm
         _tenthGroup = value
     End Sub
 
-    Friend Function GetUwRadioButton() As RadioButton
+    Friend Function GetRejectChangesRadio() As RadioButton
         Return _rejectChangesRadio
     End Function
-    Friend Sub SetUwRadioButton(ByVal value As RadioButton)
+    Friend Sub SetRejectChangesRadio(ByVal value As RadioButton)
         _rejectChangesRadio = value
     End Sub
 
-    Friend Function GetAcceptChangesRb() As RadioButton
+    Friend Function GetAcceptChangesRadio() As RadioButton
         Return _acceptChangesRadio
     End Function
-    Friend Sub SetAcceptChangesRb(ByVal value As RadioButton)
+    Friend Sub SetAcceptChangesRadio(ByVal value As RadioButton)
         _acceptChangesRadio = value
     End Sub
 
     Friend Function GetTabPage04() As TabPage
-        Return _layoutTab
+        Return _removeObjectsTabPage
     End Function
     Friend Sub SetTabPage04(ByVal value As TabPage)
-        _layoutTab = value
+        _removeObjectsTabPage = value
     End Sub
 
     Friend Function GetPanel3() As Panel
@@ -144,10 +144,10 @@ Partial Class OptionsForm
     End Sub
 
     Friend Function GetCheckBox05() As CheckBox
-        Return _extraOptionCheck4
+        Return _checkBox05
     End Function
     Friend Sub SetCheckBox05(ByVal value As CheckBox)
-        _extraOptionCheck4 = value
+        _checkBox05 = value
     End Sub
 
     Friend Function GetGroupBox16() As GroupBox
@@ -207,10 +207,10 @@ Partial Class OptionsForm
     End Sub
 
     Friend Function GetTabPage06() As TabPage
-        Return _thirdTab
+        Return _pageSetupTabPage
     End Function
     Friend Sub SetTabPage06(ByVal value As TabPage)
-        _thirdTab = value
+        _pageSetupTabPage = value
     End Sub
 
     Friend Function GetTabControl07() As TabControl
@@ -234,38 +234,38 @@ Partial Class OptionsForm
         _firstGroup = value
     End Sub
 
-    Friend Function GetTuNumericUpDown() As NumericUpDown
+    Friend Function GetGutterNumeric() As NumericUpDown
         Return _gutterNumeric
     End Function
-    Friend Sub SetTuNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetGutterNumeric(ByVal value As NumericUpDown)
         _gutterNumeric = value
     End Sub
 
-    Friend Function GetTvNumericUpDown() As NumericUpDown
+    Friend Function GetLeftNumeric() As NumericUpDown
         Return _leftNumeric
     End Function
-    Friend Sub SetTvNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetLeftNumeric(ByVal value As NumericUpDown)
         _leftNumeric = value
     End Sub
 
-    Friend Function GetTwNumericUpDown() As NumericUpDown
+    Friend Function GetRightNumeric() As NumericUpDown
         Return _rightNumeric
     End Function
-    Friend Sub SetTwNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetRightNumeric(ByVal value As NumericUpDown)
         _rightNumeric = value
     End Sub
 
-    Friend Function GetTxNumericUpDown() As NumericUpDown
+    Friend Function GetBottomNumeric() As NumericUpDown
         Return _bottomNumeric
     End Function
-    Friend Sub SetTxNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetBottomNumeric(ByVal value As NumericUpDown)
         _bottomNumeric = value
     End Sub
 
-    Friend Function GetTtNumericUpDown() As NumericUpDown
+    Friend Function GetTopNumeric() As NumericUpDown
         Return _topNumeric
     End Function
-    Friend Sub SetTtNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetTopNumeric(ByVal value As NumericUpDown)
         _topNumeric = value
     End Sub
 
@@ -423,17 +423,17 @@ Partial Class OptionsForm
         _fifthGroup = value
     End Sub
 
-    Friend Function GetTyNumericUpDown() As NumericUpDown
+    Friend Function GetHeightNumeric() As NumericUpDown
         Return _heightNumeric
     End Function
-    Friend Sub SetTyNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetHeightNumeric(ByVal value As NumericUpDown)
         _heightNumeric = value
     End Sub
 
-    Friend Function GetTzNumericUpDown() As NumericUpDown
+    Friend Function GetWidthNumeric() As NumericUpDown
         Return _widthNumeric
     End Function
-    Friend Sub SetTzNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetWidthNumeric(ByVal value As NumericUpDown)
         _widthNumeric = value
     End Sub
 
@@ -479,10 +479,10 @@ Partial Class OptionsForm
         _twentiethGroup = value
     End Sub
 
-    Friend Function GetUcCheckBox() As CheckBox
+    Friend Function GetSuppressCheck() As CheckBox
         Return _suppressCheck
     End Function
-    Friend Sub SetUcCheckBox(ByVal value As CheckBox)
+    Friend Sub SetSuppressCheck(ByVal value As CheckBox)
         _suppressCheck = value
     End Sub
 
@@ -507,17 +507,17 @@ Partial Class OptionsForm
         _twentyFirstGroup = value
     End Sub
 
-    Friend Function GetUbNumericUpDown() As NumericUpDown
+    Friend Function GetFooterNumeric() As NumericUpDown
         Return _footerNumeric
     End Function
-    Friend Sub SetUbNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetFooterNumeric(ByVal value As NumericUpDown)
         _footerNumeric = value
     End Sub
 
-    Friend Function GetUaNumericUpDown() As NumericUpDown
+    Friend Function GetHeaderNumeric() As NumericUpDown
         Return _headerNumeric
     End Function
-    Friend Sub SetUaNumericUpDown(ByVal value As NumericUpDown)
+    Friend Sub SetHeaderNumeric(ByVal value As NumericUpDown)
         _headerNumeric = value
     End Sub
 
@@ -549,18 +549,18 @@ Partial Class OptionsForm
         _twentyFirstLabel = value
     End Sub
 
-    Friend Function GetTaCheckBox() As CheckBox
-        Return _fifthCheck
+    Friend Function GetFirstFlagCheck() As CheckBox
+        Return _firstFlagCheck
     End Function
-    Friend Sub SetTaCheckBox(ByVal value As CheckBox)
-        _fifthCheck = value
+    Friend Sub SetFirstFlagCheck(ByVal value As CheckBox)
+        _firstFlagCheck = value
     End Sub
 
-    Friend Function GetTbCheckBox() As CheckBox
-        Return _sixthCheck
+    Friend Function GetSecondFlagCheck() As CheckBox
+        Return _secondFlagCheck
     End Function
-    Friend Sub SetTbCheckBox(ByVal value As CheckBox)
-        _sixthCheck = value
+    Friend Sub SetSecondFlagCheck(ByVal value As CheckBox)
+        _secondFlagCheck = value
     End Sub
 
     Friend Function GetTcGroupBox() As GroupBox
@@ -577,18 +577,18 @@ Partial Class OptionsForm
         _twentyFourthLabel = value
     End Sub
 
-    Friend Function GetTeComboBox() As ComboBox
+    Friend Function GetVerticalComboBox() As ComboBox
         Return _verticalComboBox
     End Function
-    Friend Sub SetTeComboBox(ByVal value As ComboBox)
+    Friend Sub SetVerticalComboBox(ByVal value As ComboBox)
         _verticalComboBox = value
     End Sub
 
     Friend Function GetTabPage11() As TabPage
-        Return _fourthTab
+        Return _splitTabPage
     End Function
     Friend Sub SetTabPage11(ByVal value As TabPage)
-        _fourthTab = value
+        _splitTabPage = value
     End Sub
 
     Friend Function GetPanel5() As Panel
@@ -633,11 +633,11 @@ Partial Class OptionsForm
         _rbSepBySection = value
     End Sub
 
-    Friend Function GetTabPage12() As TabPage
-        Return _fifthTab
+    Friend Function GetHeaderFooterTabPage() As TabPage
+        Return _headerFooterTabPage
     End Function
-    Friend Sub SetTabPage12(ByVal value As TabPage)
-        _fifthTab = value
+    Friend Sub SetHeaderFooterTabPage(ByVal value As TabPage)
+        _headerFooterTabPage = value
     End Sub
 
     Friend Function GetPanel6() As Panel
@@ -669,10 +669,10 @@ Partial Class OptionsForm
     End Sub
 
     Friend Function GetTabPage13() As TabPage
-        Return _sixthTab
+        Return _mergeTabPage
     End Function
     Friend Sub SetTabPage13(ByVal value As TabPage)
-        _sixthTab = value
+        _mergeTabPage = value
     End Sub
 
     Friend Function GetPanel7() As Panel
@@ -710,11 +710,11 @@ Partial Class OptionsForm
         _mergeTextBox = value
     End Sub
 
-    Friend Function GetUgTabPage() As TabPage
-        Return _tenthTab
+    Friend Function GetOutputFolderTabPage() As TabPage
+        Return _outputFolderTabPage
     End Function
-    Friend Sub SetUgTabPage(ByVal value As TabPage)
-        _tenthTab = value
+    Friend Sub SetOutputFolderTabPage(ByVal value As TabPage)
+        _outputFolderTabPage = value
     End Sub
 
     Friend Function GetUhPanel() As Panel
@@ -780,38 +780,38 @@ Partial Class OptionsForm
         _eighthPanel = value
     End Sub
 
-    Friend Function GetUqCheckBox() As CheckBox
+    Friend Function GetOverwriteCheck() As CheckBox
         Return _overwriteCheck
     End Function
-    Friend Sub SetUqCheckBox(ByVal value As CheckBox)
+    Friend Sub SetOverwriteCheck(ByVal value As CheckBox)
         _overwriteCheck = value
     End Sub
 
-    Friend Function GetUrCheckBox() As CheckBox
+    Friend Function GetSameFolderCheck() As CheckBox
         Return _sameFolderCheck
     End Function
-    Friend Sub SetUrCheckBox(ByVal value As CheckBox)
+    Friend Sub SetSameFolderCheck(ByVal value As CheckBox)
         _sameFolderCheck = value
     End Sub
 
-    Friend Function GetUsButton() As Button
+    Friend Function GetTargetFolderButton() As Button
         Return _targetFolderButton
     End Function
-    Friend Sub SetUsButton(ByVal value As Button)
+    Friend Sub SetTargetFolderButton(ByVal value As Button)
         _targetFolderButton = value
     End Sub
 
-    Friend Function GetUtTextBox() As TextBox
+    Friend Function GetTargetFolderTextBox() As TextBox
         Return _targetFolderTextBox
     End Function
-    Friend Sub SetUtTextBox(ByVal value As TextBox)
+    Friend Sub SetTargetFolderTextBox(ByVal value As TextBox)
         _targetFolderTextBox = value
     End Sub
 
-    Friend Function GetUuCheckBox() As CheckBox
+    Friend Function GetTargetFolderCheck() As CheckBox
         Return _targetFolderCheck
     End Function
-    Friend Sub SetUuCheckBox(ByVal value As CheckBox)
+    Friend Sub SetTargetFolderCheck(ByVal value As CheckBox)
         _targetFolderCheck = value
     End Sub
 
@@ -948,10 +948,10 @@ Partial Class OptionsForm
         _nineteenthLabel = value
     End Sub
 
-    Friend Function GetFolderBrowserDialog1() As FolderBrowserDialog
+    Friend Function GetFolderBrowser() As FolderBrowserDialog
         Return _folderBrowser
     End Function
-    Friend Sub SetFolderBrowserDialog1(ByVal value As FolderBrowserDialog)
+    Friend Sub SetFolderBrowser(ByVal value As FolderBrowserDialog)
         _folderBrowser = value
     End Sub
 

@@ -7,17 +7,17 @@ Partial Class OptionsForm
 
     Friend WithEvents _mainLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _mainTabs As System.Windows.Forms.TabControl
-    Friend WithEvents _generalTab As System.Windows.Forms.TabPage
-    Friend WithEvents _layoutTab As System.Windows.Forms.TabPage
-    Friend WithEvents _extraOptionCheck4 As System.Windows.Forms.CheckBox
-    Friend WithEvents _thirdTab As System.Windows.Forms.TabPage
+    Friend WithEvents _trackChangesTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents _removeObjectsTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents _checkBox05 As System.Windows.Forms.CheckBox
+    Friend WithEvents _pageSetupTabPage As System.Windows.Forms.TabPage
     Friend WithEvents _secondTabs As System.Windows.Forms.TabControl
     Friend WithEvents _seventhTab As System.Windows.Forms.TabPage
     Friend WithEvents _eighthTab As System.Windows.Forms.TabPage
     Friend WithEvents _ninthTab As System.Windows.Forms.TabPage
-    Friend WithEvents _fourthTab As System.Windows.Forms.TabPage
-    Friend WithEvents _fifthTab As System.Windows.Forms.TabPage
-    Friend WithEvents _sixthTab As System.Windows.Forms.TabPage
+    Friend WithEvents _splitTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents _headerFooterTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents _mergeTabPage As System.Windows.Forms.TabPage
     Friend WithEvents _thirdGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _ninthLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _seventhLabel As System.Windows.Forms.Label
@@ -58,8 +58,8 @@ Partial Class OptionsForm
     Friend WithEvents _twentyFirstLabel As System.Windows.Forms.Label
     Friend WithEvents _twentySecondLabel As System.Windows.Forms.Label
     Friend WithEvents _twentyThirdLabel As System.Windows.Forms.Label
-    Friend WithEvents _fifthCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents _sixthCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents _firstFlagCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents _secondFlagCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _twentySecondGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _twentyFourthLabel As System.Windows.Forms.Label
     Friend WithEvents _verticalComboBox As System.Windows.Forms.ComboBox
@@ -79,9 +79,9 @@ Partial Class OptionsForm
     Friend WithEvents _firstPanel As System.Windows.Forms.Panel
     Friend WithEvents _suppressCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _fourthLayout As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents _firstButton As System.Windows.Forms.Button
-    Friend WithEvents _secondButton As System.Windows.Forms.Button
-    Friend WithEvents _tenthTab As System.Windows.Forms.TabPage
+    Friend WithEvents _okButton As System.Windows.Forms.Button
+    Friend WithEvents _cancelButton As System.Windows.Forms.Button
+    Friend WithEvents _outputFolderTabPage As System.Windows.Forms.TabPage
     Friend WithEvents _processPanel As System.Windows.Forms.Panel
     Friend WithEvents _fourthPanel As System.Windows.Forms.Panel
     Friend WithEvents _panel66Holder As System.Windows.Forms.Panel

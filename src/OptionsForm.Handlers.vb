@@ -25,7 +25,7 @@ Partial Public Class OptionsForm
             End If
 
             GetLabel43.Text = StringTable.GetText420()
-            Text12.Text = StringTable.GetText428()
+            GetLabel46.Text = StringTable.GetText428()
             GetLabel42.Text = StringTable.GetText419()
             GetLabel41.Text = StringTable.GetText426()
         End If
@@ -33,7 +33,7 @@ Partial Public Class OptionsForm
             GetComboBox45.Enabled = False
             GetComboBox45.Text = StringTable.GetText419()
             GetLabel43.Text = StringTable.GetText420()
-            Text12.Text = StringTable.GetText428()
+            GetLabel46.Text = StringTable.GetText428()
             GetLabel42.Text = StringTable.GetText607()
             GetLabel41.Text = StringTable.GetText608()
         End If
@@ -45,13 +45,13 @@ Partial Public Class OptionsForm
                 End If
                 GetComboBox45.Text = StringTable.GetText607()
                 GetLabel43.Text = StringTable.GetText420()
-                Text12.Text = StringTable.GetText428()
+                GetLabel46.Text = StringTable.GetText428()
                 GetLabel42.Text = StringTable.GetText608()
                 GetLabel41.Text = StringTable.GetText607()
             Else
                 GetComboBox45.Text = StringTable.GetText420()
                 GetLabel43.Text = StringTable.GetText608()
-                Text12.Text = StringTable.GetText607()
+                GetLabel46.Text = StringTable.GetText607()
                 GetLabel42.Text = StringTable.GetText419()
                 GetLabel41.Text = StringTable.GetText426()
             End If
@@ -73,7 +73,7 @@ Partial Public Class OptionsForm
 
             GetComboBox45.Text = StringTable.GetText607()
             GetLabel43.Text = StringTable.GetText420()
-            Text12.Text = StringTable.GetText428()
+            GetLabel46.Text = StringTable.GetText428()
             GetLabel42.Text = StringTable.GetText607()
             GetLabel41.Text = StringTable.GetText608()
         Else
@@ -108,19 +108,18 @@ Partial Public Class OptionsForm
             TakePageSizeFromText()
             ' Each NumericUpDown must accept the incoming value within its Minimum and Maximum, or
             ' setting Value throws.
-            Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
-            GetTzNumericUpDown.Value = GetTyNumericUpDown.Value
-            GetTyNumericUpDown.Value = d1
+            Dim d1 As Double = Convert.ToDouble(GetWidthNumeric.Value)
+            GetWidthNumeric.Value = GetHeightNumeric.Value
+            GetHeightNumeric.Value = d1
         End If
 
         If GetRadioButton39.Checked Then
-            ' Rotates four values: Tt, OLDPO, OldNum10_old, NumericUpDown18 holding 1, 2, 3, 4
-            ' become 2, 3, 4, 1.
-            Dim d4 As Double = Convert.ToDouble(GetTtNumericUpDown.Value)
-            GetTtNumericUpDown.Value = OLDPO.Value
-            OLDPO.Value = OldNum10_old.Value
-            OldNum10_old.Value = NumericUpDown18.Value
-            NumericUpDown18.Value = d4
+            ' Rotates the margins: top, left, bottom and right holding 1, 2, 3, 4 become 2, 3, 4, 1.
+            Dim d4 As Double = Convert.ToDouble(GetTopNumeric.Value)
+            GetTopNumeric.Value = GetLeftNumeric.Value
+            GetLeftNumeric.Value = GetBottomNumeric.Value
+            GetBottomNumeric.Value = GetRightNumeric.Value
+            GetRightNumeric.Value = d4
         End If
 
         If GetRadioButton39.Checked And GetComboBox35.SelectedIndex = 2 Then
@@ -129,13 +128,13 @@ Partial Public Class OptionsForm
             End If
             GetComboBox45.Text = StringTable.GetText607()
             GetLabel43.Text = StringTable.GetText420()
-            Text12.Text = StringTable.GetText428()
+            GetLabel46.Text = StringTable.GetText428()
             GetLabel42.Text = StringTable.GetText608()
             GetLabel41.Text = StringTable.GetText607()
         ElseIf GetRadioButton38.Checked And GetComboBox35.SelectedIndex = 2 Then
             GetComboBox45.Text = StringTable.GetText420()
             GetLabel43.Text = StringTable.GetText608()
-            Text12.Text = StringTable.GetText607()
+            GetLabel46.Text = StringTable.GetText607()
             GetLabel42.Text = StringTable.GetText419()
             GetLabel41.Text = StringTable.GetText426()
         End If
@@ -147,8 +146,8 @@ Partial Public Class OptionsForm
     ''' from the Text shown before a swap reads it.
     ''' </summary>
     Private Sub TakePageSizeFromText()
-        GetTzNumericUpDown.Value = Convert.ToDecimal(GetTzNumericUpDown.Text)
-        GetTyNumericUpDown.Value = Convert.ToDecimal(GetTyNumericUpDown.Text)
+        GetWidthNumeric.Value = Convert.ToDecimal(GetWidthNumeric.Text)
+        GetHeightNumeric.Value = Convert.ToDecimal(GetHeightNumeric.Text)
     End Sub
 
     Private Sub OnReverseSwapChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _portraitRadio.CheckedChanged
@@ -158,59 +157,59 @@ Partial Public Class OptionsForm
     Private Sub ApplyReverseSwap()
         If Not _isLoaded Then Exit Sub
         If GetRadioButton38.Checked Then
-            ' Exact inverse of the forward rotation and Tz/Ty swap: 2, 3, 4, 1 returns to 1, 2, 3,
-            ' 4.
-            Dim d2 As Double = Convert.ToDouble(NumericUpDown18.Value)
-            NumericUpDown18.Value = OldNum10_old.Value
-            OldNum10_old.Value = OLDPO.Value
-            OLDPO.Value = GetTtNumericUpDown.Value
-            GetTtNumericUpDown.Value = d2
+            ' Exact inverse of the forward rotation and the width and height swap: 2, 3, 4, 1 returns
+            ' to 1, 2, 3, 4.
+            Dim d2 As Double = Convert.ToDouble(GetRightNumeric.Value)
+            GetRightNumeric.Value = GetBottomNumeric.Value
+            GetBottomNumeric.Value = GetLeftNumeric.Value
+            GetLeftNumeric.Value = GetTopNumeric.Value
+            GetTopNumeric.Value = d2
 
             TakePageSizeFromText()
-            Dim d1 As Double = Convert.ToDouble(GetTzNumericUpDown.Value)
-            GetTzNumericUpDown.Value = GetTyNumericUpDown.Value
-            GetTyNumericUpDown.Value = d1
+            Dim d1 As Double = Convert.ToDouble(GetWidthNumeric.Value)
+            GetWidthNumeric.Value = GetHeightNumeric.Value
+            GetHeightNumeric.Value = d1
 
         End If
     End Sub
 
     Private Sub OnBrowseFolderClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _targetFolderButton.Click
-        FolderBrowserDialog1.Description = StringTable.GetText609()
-        FolderBrowserDialog1.ShowDialog()
+        GetFolderBrowser.Description = StringTable.GetText609()
+        GetFolderBrowser.ShowDialog()
         ' In Visual Basic, comparing a string with Nothing matches the empty string, so an empty
         ' path is rejected too.
-        If FolderBrowserDialog1.SelectedPath <> StringTable.GetText36() And FolderBrowserDialog1.SelectedPath <> Nothing Then
-            GetUtTextBox.Text = FolderBrowserDialog1.SelectedPath
+        If GetFolderBrowser.SelectedPath <> StringTable.GetText36() And GetFolderBrowser.SelectedPath <> Nothing Then
+            GetTargetFolderTextBox.Text = GetFolderBrowser.SelectedPath
         End If
     End Sub
 
     ''' <summary>
-    ''' Keeps CHECKBOX_click_label_create the inverse of GetUuCheckBox.
+    ''' Keeps GetSameFolderCheck the inverse of GetTargetFolderCheck.
     ''' </summary>
     Private Sub OnInvertChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _targetFolderCheck.CheckedChanged
-        If GetUuCheckBox.Checked Then
-            CHECKBOX_click_label_create.Checked = False
+        If GetTargetFolderCheck.Checked Then
+            GetSameFolderCheck.Checked = False
         Else
-            CHECKBOX_click_label_create.Checked = True
+            GetSameFolderCheck.Checked = True
         End If
 
     End Sub
 
     Private Sub OnAdvancedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _sameFolderCheck.CheckedChanged
-        ' Checked locks out the folder box, browse button and GetUqCheckBox; unchecked re-enables
+        ' Checked locks out the folder box, browse button and overwrite box; unchecked re-enables
         ' and rechecks them.
-        If CHECKBOX_click_label_create.Checked Then
-            GetUuCheckBox.Checked = False
-            GetUtTextBox.Enabled = False
-            GetUsButton.Enabled = False
-            GetUqCheckBox.Checked = False
-            GetUqCheckBox.Enabled = False
+        If GetSameFolderCheck.Checked Then
+            GetTargetFolderCheck.Checked = False
+            GetTargetFolderTextBox.Enabled = False
+            GetTargetFolderButton.Enabled = False
+            GetOverwriteCheck.Checked = False
+            GetOverwriteCheck.Enabled = False
         Else
-            GetUuCheckBox.Checked = True
-            GetUtTextBox.Enabled = True
-            GetUsButton.Enabled = True
-            GetUqCheckBox.Checked = True
-            GetUqCheckBox.Enabled = True
+            GetTargetFolderCheck.Checked = True
+            GetTargetFolderTextBox.Enabled = True
+            GetTargetFolderButton.Enabled = True
+            GetOverwriteCheck.Checked = True
+            GetOverwriteCheck.Enabled = True
         End If
     End Sub
 

@@ -7,14 +7,14 @@ Partial Public Class OptionsForm
     Private Sub InitializeComponent()
         SetTableLayoutPanel01(New TableLayoutPanel())
         SetUdTableLayoutPanel(New TableLayoutPanel())
-        SetUeButton(New Button())
-        SetUfButton(New Button())
+        SetOkButton(New Button())
+        SetCancelButton(New Button())
         SetTabControl02(New TabControl())
         SetTabPage03(New TabPage())
         SetPanel2(New Panel())
         SetUxGroupBox(New GroupBox())
-        SetUwRadioButton(New RadioButton())
-        SetAcceptChangesRb(New RadioButton())
+        SetRejectChangesRadio(New RadioButton())
+        SetAcceptChangesRadio(New RadioButton())
         SetTabPage04(New TabPage())
         SetPanel3(New Panel())
         SetChkRmvObjInside(New CheckBox())
@@ -38,11 +38,11 @@ Partial Public Class OptionsForm
         SetTabControl07(New TabControl())
         SetTabPage08(New TabPage())
         SetGroupBox31(New GroupBox())
-        SetTuNumericUpDown(New NumericUpDown())
-        SetTvNumericUpDown(New NumericUpDown())
-        SetTwNumericUpDown(New NumericUpDown())
-        SetTxNumericUpDown(New NumericUpDown())
-        SetTtNumericUpDown(New NumericUpDown())
+        SetGutterNumeric(New NumericUpDown())
+        SetLeftNumeric(New NumericUpDown())
+        SetRightNumeric(New NumericUpDown())
+        SetBottomNumeric(New NumericUpDown())
+        SetTopNumeric(New NumericUpDown())
         SetComboBox45(New ComboBox())
         SetLabel44(New Label())
         SetLabel40(New Label())
@@ -65,29 +65,29 @@ Partial Public Class OptionsForm
         SetLabel22(New Label())
         SetComboBox23(New ComboBox())
         SetGroupBox18(New GroupBox())
-        SetTyNumericUpDown(New NumericUpDown())
-        SetTzNumericUpDown(New NumericUpDown())
+        SetHeightNumeric(New NumericUpDown())
+        SetWidthNumeric(New NumericUpDown())
         SetLabel27(New Label())
         SetLabel26(New Label())
         SetComboBox25(New ComboBox())
         SetLabel24(New Label())
         SetTabPage10(New TabPage())
         SetGroupBox47(New GroupBox())
-        SetUcCheckBox(New CheckBox())
+        SetSuppressCheck(New CheckBox())
         SetLabel48(New Label())
         SetComboBox49(New ComboBox())
         SetGroupBox50(New GroupBox())
-        SetUbNumericUpDown(New NumericUpDown())
-        SetUaNumericUpDown(New NumericUpDown())
+        SetFooterNumeric(New NumericUpDown())
+        SetHeaderNumeric(New NumericUpDown())
         SetTsPanel(New Panel())
         SetLabel52(New Label())
         SetSzLabel(New Label())
         SetLabel51(New Label())
-        SetTaCheckBox(New CheckBox())
-        SetTbCheckBox(New CheckBox())
+        SetFirstFlagCheck(New CheckBox())
+        SetSecondFlagCheck(New CheckBox())
         SetTcGroupBox(New GroupBox())
         SetTdLabel(New Label())
-        SetTeComboBox(New ComboBox())
+        SetVerticalComboBox(New ComboBox())
         SetTabPage11(New TabPage())
         SetPanel5(New Panel())
         SetLabel262(New Label())
@@ -95,7 +95,7 @@ Partial Public Class OptionsForm
         SetGroupBox23(New GroupBox())
         SetRbSapByPage(New RadioButton())
         SetRbSepBySection(New RadioButton())
-        SetTabPage12(New TabPage())
+        SetHeaderFooterTabPage(New TabPage())
         SetPanel6(New Panel())
         SetGroupBox25(New GroupBox())
         SetRbRmvFooter(New CheckBox())
@@ -106,7 +106,7 @@ Partial Public Class OptionsForm
         SetGroupBox28(New GroupBox())
         SetLabel272(New Label())
         SetTxtMerge(New TextBox())
-        SetUgTabPage(New TabPage())
+        SetOutputFolderTabPage(New TabPage())
         SetUhPanel(New Panel())
         SetUiPanel(New Panel())
         SetUjPanel(New Panel())
@@ -116,11 +116,11 @@ Partial Public Class OptionsForm
         SetUnPanel(New Panel())
         SetUoLabel(New Label())
         SetUpPanel(New Panel())
-        SetUqCheckBox(New CheckBox())
-        SetUrCheckBox(New CheckBox())
-        SetUsButton(New Button())
-        SetUtTextBox(New TextBox())
-        SetUuCheckBox(New CheckBox())
+        SetOverwriteCheck(New CheckBox())
+        SetSameFolderCheck(New CheckBox())
+        SetTargetFolderButton(New Button())
+        SetTargetFolderTextBox(New TextBox())
+        SetTargetFolderCheck(New CheckBox())
         SetPnlChk(New Panel())
         SetChkStartConversion(New CheckBox())
         SetGroupBox14(New GroupBox())
@@ -140,7 +140,7 @@ Partial Public Class OptionsForm
         SetTpGroupBox(New GroupBox())
         SetTqTableLayoutPanel(New TableLayoutPanel())
         SetTrLabel(New Label())
-        SetFolderBrowserDialog1(New FolderBrowserDialog())
+        SetFolderBrowser(New FolderBrowserDialog())
         GetTableLayoutPanel01().SuspendLayout()
         GetUdTableLayoutPanel().SuspendLayout()
         GetTabControl02().SuspendLayout()
@@ -157,34 +157,34 @@ Partial Public Class OptionsForm
         GetTabControl07().SuspendLayout()
         GetTabPage08().SuspendLayout()
         GetGroupBox31().SuspendLayout()
-        CType(GetTuNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTvNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTwNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTxNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTtNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetGutterNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetLeftNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetRightNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetBottomNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetTopNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
         GetGroupBox32().SuspendLayout()
         GetGroupBox33().SuspendLayout()
         GetTabPage09().SuspendLayout()
         GetGroupBox19().SuspendLayout()
         GetGroupBox18().SuspendLayout()
-        CType(GetTyNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTzNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetHeightNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetWidthNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
         GetTabPage10().SuspendLayout()
         GetGroupBox47().SuspendLayout()
         GetGroupBox50().SuspendLayout()
-        CType(GetUbNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetUaNumericUpDown(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetFooterNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(GetHeaderNumeric(), System.ComponentModel.ISupportInitialize).BeginInit()
         GetTcGroupBox().SuspendLayout()
         GetTabPage11().SuspendLayout()
         GetPanel5().SuspendLayout()
         GetGroupBox23().SuspendLayout()
-        GetTabPage12().SuspendLayout()
+        GetHeaderFooterTabPage().SuspendLayout()
         GetPanel6().SuspendLayout()
         GetGroupBox25().SuspendLayout()
         GetTabPage13().SuspendLayout()
         GetPanel7().SuspendLayout()
         GetGroupBox28().SuspendLayout()
-        GetUgTabPage().SuspendLayout()
+        GetOutputFolderTabPage().SuspendLayout()
         GetUhPanel().SuspendLayout()
         GetPnlChk().SuspendLayout()
         GetTableLayoutPanel15().SuspendLayout()
@@ -220,8 +220,8 @@ Partial Public Class OptionsForm
             .ColumnCount = 2
             .ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 50.0!))
             .ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 50.0!))
-            .Controls.Add(GetUeButton(), 0, 0)
-            .Controls.Add(GetUfButton(), 1, 0)
+            .Controls.Add(GetOkButton(), 0, 0)
+            .Controls.Add(GetCancelButton(), 1, 0)
             .Dock = DockStyle.Fill
             .Location = New Point(2, 437)
             .Margin = New Padding(1)
@@ -232,7 +232,7 @@ Partial Public Class OptionsForm
             .TabIndex = 2
         End With
 
-        With GetUeButton()
+        With GetOkButton()
             .BackColor = Color.Transparent
             .Dock = DockStyle.Fill
             .Font = New Font(StringTable.GetText372(), 11.0!)
@@ -247,7 +247,7 @@ Partial Public Class OptionsForm
             .UseVisualStyleBackColor = False
         End With
 
-        With GetUfButton()
+        With GetCancelButton()
             .BackColor = Color.Transparent
             .Dock = DockStyle.Fill
             .Font = New Font(StringTable.GetText372(), 11.0!)
@@ -268,9 +268,9 @@ Partial Public Class OptionsForm
             .Controls.Add(GetTabPage04())
             .Controls.Add(GetTabPage06())
             .Controls.Add(GetTabPage11())
-            .Controls.Add(GetTabPage12())
+            .Controls.Add(GetHeaderFooterTabPage())
             .Controls.Add(GetTabPage13())
-            .Controls.Add(GetUgTabPage())
+            .Controls.Add(GetOutputFolderTabPage())
             .Dock = DockStyle.Fill
             .Font = New Font(StringTable.GetText162(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             .Location = New Point(4, 4)
@@ -305,8 +305,8 @@ Partial Public Class OptionsForm
         End With
 
         With GetUxGroupBox()
-            .Controls.Add(GetUwRadioButton())
-            .Controls.Add(GetAcceptChangesRb())
+            .Controls.Add(GetRejectChangesRadio())
+            .Controls.Add(GetAcceptChangesRadio())
             .ForeColor = Color.SteelBlue
             .Location = New Point(10, 10)
             .Name = StringTable.GetText378()
@@ -315,7 +315,7 @@ Partial Public Class OptionsForm
             .TabStop = False
         End With
 
-        With GetUwRadioButton()
+        With GetRejectChangesRadio()
             .AutoSize = True
             .Font = New Font(StringTable.GetText162(), 9.5!)
             .ForeColor = SystemColors.HotTrack
@@ -327,7 +327,7 @@ Partial Public Class OptionsForm
             .UseVisualStyleBackColor = True
         End With
 
-        With GetAcceptChangesRb()
+        With GetAcceptChangesRadio()
             .Checked = True
             .Font = New Font(StringTable.GetText162(), 9.5!)
             .ForeColor = SystemColors.HotTrack
@@ -611,11 +611,11 @@ Partial Public Class OptionsForm
         End With
 
         With GetGroupBox31()
-            .Controls.Add(GetTuNumericUpDown())
-            .Controls.Add(GetTvNumericUpDown())
-            .Controls.Add(GetTwNumericUpDown())
-            .Controls.Add(GetTxNumericUpDown())
-            .Controls.Add(GetTtNumericUpDown())
+            .Controls.Add(GetGutterNumeric())
+            .Controls.Add(GetLeftNumeric())
+            .Controls.Add(GetRightNumeric())
+            .Controls.Add(GetBottomNumeric())
+            .Controls.Add(GetTopNumeric())
             .Controls.Add(GetComboBox45())
             .Controls.Add(GetLabel44())
             .Controls.Add(GetLabel40())
@@ -633,7 +633,7 @@ Partial Public Class OptionsForm
             .Text = StringTable.GetText413()
         End With
 
-        With GetTuNumericUpDown()
+        With GetGutterNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Increment = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -647,7 +647,7 @@ Partial Public Class OptionsForm
             .Value = New Decimal(New Integer() {1, 0, 0, 0})
         End With
 
-        With GetTvNumericUpDown()
+        With GetLeftNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Increment = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -661,7 +661,7 @@ Partial Public Class OptionsForm
             .Value = New Decimal(New Integer() {1, 0, 0, 0})
         End With
 
-        With GetTwNumericUpDown()
+        With GetRightNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Increment = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -675,7 +675,7 @@ Partial Public Class OptionsForm
             .Value = New Decimal(New Integer() {1, 0, 0, 0})
         End With
 
-        With GetTxNumericUpDown()
+        With GetBottomNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Increment = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -689,7 +689,7 @@ Partial Public Class OptionsForm
             .Value = New Decimal(New Integer() {1, 0, 0, 0})
         End With
 
-        With GetTtNumericUpDown()
+        With GetTopNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Increment = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -947,8 +947,8 @@ Partial Public Class OptionsForm
         End With
 
         With GetGroupBox18()
-            .Controls.Add(GetTyNumericUpDown())
-            .Controls.Add(GetTzNumericUpDown())
+            .Controls.Add(GetHeightNumeric())
+            .Controls.Add(GetWidthNumeric())
             .Controls.Add(GetLabel272())
             .Controls.Add(GetLabel262())
             .Controls.Add(GetComboBox25())
@@ -962,7 +962,7 @@ Partial Public Class OptionsForm
             .Text = StringTable.GetText471()
         End With
 
-        With GetTyNumericUpDown()
+        With GetHeightNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Increment = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -976,7 +976,7 @@ Partial Public Class OptionsForm
             .Value = New Decimal(New Integer() {1, 0, 0, 0})
         End With
 
-        With GetTzNumericUpDown()
+        With GetWidthNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Increment = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -1048,7 +1048,7 @@ Partial Public Class OptionsForm
         End With
 
         With GetGroupBox47()
-            .Controls.Add(GetUcCheckBox())
+            .Controls.Add(GetSuppressCheck())
             .Controls.Add(GetLabel48())
             .Controls.Add(GetComboBox49())
             .Font = New Font(StringTable.GetText162(), 9.75!)
@@ -1060,7 +1060,7 @@ Partial Public Class OptionsForm
             .Text = StringTable.GetText502()
         End With
 
-        With GetUcCheckBox()
+        With GetSuppressCheck()
             .AutoSize = True
             .Font = New Font(StringTable.GetText162(), 9.5!)
             .ForeColor = SystemColors.HotTrack
@@ -1095,14 +1095,14 @@ Partial Public Class OptionsForm
         End With
 
         With GetGroupBox50()
-            .Controls.Add(GetUbNumericUpDown())
-            .Controls.Add(GetUaNumericUpDown())
+            .Controls.Add(GetFooterNumeric())
+            .Controls.Add(GetHeaderNumeric())
             .Controls.Add(GetTsPanel())
             .Controls.Add(GetLabel52())
             .Controls.Add(GetSzLabel())
             .Controls.Add(GetLabel51())
-            .Controls.Add(GetTaCheckBox())
-            .Controls.Add(GetTbCheckBox())
+            .Controls.Add(GetFirstFlagCheck())
+            .Controls.Add(GetSecondFlagCheck())
             .Font = New Font(StringTable.GetText162(), 9.75!)
             .Location = New Point(7, 111)
             .Name = StringTable.GetText513()
@@ -1112,7 +1112,7 @@ Partial Public Class OptionsForm
             .Text = StringTable.GetText514()
         End With
 
-        With GetUbNumericUpDown()
+        With GetFooterNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Font = New Font(StringTable.GetText162(), 9.5!)
@@ -1127,7 +1127,7 @@ Partial Public Class OptionsForm
             .Value = New Decimal(New Integer() {5, 0, 0, 65536})
         End With
 
-        With GetUaNumericUpDown()
+        With GetHeaderNumeric()
             .BackColor = Color.White
             .DecimalPlaces = 1
             .Font = New Font(StringTable.GetText162(), 9.5!)
@@ -1185,7 +1185,7 @@ Partial Public Class OptionsForm
             .Text = StringTable.GetText522()
         End With
 
-        With GetTaCheckBox()
+        With GetFirstFlagCheck()
             .AutoSize = True
             .Font = New Font(StringTable.GetText162(), 9.5!)
             .ForeColor = SystemColors.HotTrack
@@ -1197,7 +1197,7 @@ Partial Public Class OptionsForm
             .UseVisualStyleBackColor = True
         End With
 
-        With GetTbCheckBox()
+        With GetSecondFlagCheck()
             .AutoSize = True
             .Font = New Font(StringTable.GetText162(), 9.5!)
             .ForeColor = SystemColors.HotTrack
@@ -1211,7 +1211,7 @@ Partial Public Class OptionsForm
 
         With GetTcGroupBox()
             .Controls.Add(GetTdLabel())
-            .Controls.Add(GetTeComboBox())
+            .Controls.Add(GetVerticalComboBox())
             .Font = New Font(StringTable.GetText162(), 9.75!)
             .Location = New Point(7, 244)
             .Name = StringTable.GetText527()
@@ -1232,7 +1232,7 @@ Partial Public Class OptionsForm
             .Text = StringTable.GetText530()
         End With
 
-        With GetTeComboBox()
+        With GetVerticalComboBox()
             .DropDownStyle = ComboBoxStyle.DropDownList
             .Font = New Font(StringTable.GetText162(), 9.5!)
             .FormattingEnabled = True
@@ -1321,7 +1321,7 @@ Partial Public Class OptionsForm
             .UseVisualStyleBackColor = True
         End With
 
-        With GetTabPage12()
+        With GetHeaderFooterTabPage()
             .BackColor = Color.WhiteSmoke
             .Controls.Add(GetPanel6())
             .Location = New Point(4, 4)
@@ -1442,7 +1442,7 @@ Partial Public Class OptionsForm
             .TabIndex = 8
         End With
 
-        With GetUgTabPage()
+        With GetOutputFolderTabPage()
             .Controls.Add(GetUhPanel())
             .Location = New Point(4, 4)
             .Name = StringTable.GetText559()
@@ -1463,11 +1463,11 @@ Partial Public Class OptionsForm
             .Controls.Add(GetUnPanel())
             .Controls.Add(GetUoLabel())
             .Controls.Add(GetUpPanel())
-            .Controls.Add(GetUqCheckBox())
-            .Controls.Add(GetUrCheckBox())
-            .Controls.Add(GetUsButton())
-            .Controls.Add(GetUtTextBox())
-            .Controls.Add(GetUuCheckBox())
+            .Controls.Add(GetOverwriteCheck())
+            .Controls.Add(GetSameFolderCheck())
+            .Controls.Add(GetTargetFolderButton())
+            .Controls.Add(GetTargetFolderTextBox())
+            .Controls.Add(GetTargetFolderCheck())
             .Dock = DockStyle.Fill
             .Location = New Point(0, 0)
             .Margin = New Padding(0)
@@ -1548,7 +1548,7 @@ Partial Public Class OptionsForm
             .TabIndex = 22
         End With
 
-        With GetUqCheckBox()
+        With GetOverwriteCheck()
             .AutoSize = True
             .Checked = True
             .CheckState = CheckState.Checked
@@ -1562,7 +1562,7 @@ Partial Public Class OptionsForm
             .UseVisualStyleBackColor = True
         End With
 
-        With GetUrCheckBox()
+        With GetSameFolderCheck()
             .AutoSize = True
             .Font = New Font(StringTable.GetText29(), 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             .ForeColor = SystemColors.HotTrack
@@ -1574,7 +1574,7 @@ Partial Public Class OptionsForm
             .UseVisualStyleBackColor = True
         End With
 
-        With GetUsButton()
+        With GetTargetFolderButton()
             .BackColor = Color.SteelBlue
             .FlatStyle = FlatStyle.Popup
             .Font = New Font(StringTable.GetText29(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -1587,7 +1587,7 @@ Partial Public Class OptionsForm
             .UseVisualStyleBackColor = False
         End With
 
-        With GetUtTextBox()
+        With GetTargetFolderTextBox()
             .Font = New Font(StringTable.GetText29(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             .Location = New Point(47, 60)
             .Name = StringTable.GetText576()
@@ -1596,7 +1596,7 @@ Partial Public Class OptionsForm
             .TabIndex = 1
         End With
 
-        With GetUuCheckBox()
+        With GetTargetFolderCheck()
             .AutoSize = True
             .Checked = True
             .CheckState = CheckState.Checked
@@ -1870,11 +1870,11 @@ Partial Public Class OptionsForm
         GetTabPage08().ResumeLayout(False)
         GetGroupBox31().ResumeLayout(False)
         GetGroupBox31().PerformLayout()
-        CType(GetTuNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTvNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTwNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTxNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTtNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetGutterNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetLeftNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetRightNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetBottomNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetTopNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
         GetGroupBox32().ResumeLayout(False)
         GetGroupBox32().PerformLayout()
         GetGroupBox33().ResumeLayout(False)
@@ -1884,15 +1884,15 @@ Partial Public Class OptionsForm
         GetGroupBox19().PerformLayout()
         GetGroupBox18().ResumeLayout(False)
         GetGroupBox18().PerformLayout()
-        CType(GetTyNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTzNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetHeightNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetWidthNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
         GetTabPage10().ResumeLayout(False)
         GetGroupBox47().ResumeLayout(False)
         GetGroupBox47().PerformLayout()
         GetGroupBox50().ResumeLayout(False)
         GetGroupBox50().PerformLayout()
-        CType(GetUbNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetUaNumericUpDown(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetFooterNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(GetHeaderNumeric(), System.ComponentModel.ISupportInitialize).EndInit()
         GetTcGroupBox().ResumeLayout(False)
         GetTcGroupBox().PerformLayout()
         GetTabPage11().ResumeLayout(False)
@@ -1900,7 +1900,7 @@ Partial Public Class OptionsForm
         GetPanel5().PerformLayout()
         GetGroupBox23().ResumeLayout(False)
         GetGroupBox23().PerformLayout()
-        GetTabPage12().ResumeLayout(False)
+        GetHeaderFooterTabPage().ResumeLayout(False)
         GetPanel6().ResumeLayout(False)
         GetGroupBox25().ResumeLayout(False)
         GetGroupBox25().PerformLayout()
@@ -1909,7 +1909,7 @@ Partial Public Class OptionsForm
         GetPanel7().PerformLayout()
         GetGroupBox28().ResumeLayout(False)
         GetGroupBox28().PerformLayout()
-        GetUgTabPage().ResumeLayout(False)
+        GetOutputFolderTabPage().ResumeLayout(False)
         GetUhPanel().ResumeLayout(False)
         GetUhPanel().PerformLayout()
         GetPnlChk().ResumeLayout(False)

@@ -40,10 +40,10 @@ Partial Public Class OptionsForm
             GetTabControl02().TabPages.Remove(GetHeaderFooterTabPage())
             GetTabControl02().TabPages.Remove(GetTabPage13())
 
-            GetUuCheckBox().Checked = AppConfig.ExtraOptionA
-            GetUqCheckBox().Checked = AppConfig.ExtraOptionB
-            GetExtraOptionCheckBox().Checked = AppConfig.ExtraOptionC
-            GetUtTextBox().Text = AppConfig.ExtraText
+            GetTargetFolderCheck().Checked = AppConfig.ExtraOptionA
+            GetOverwriteCheck().Checked = AppConfig.ExtraOptionB
+            GetSameFolderCheck().Checked = AppConfig.ExtraOptionC
+            GetTargetFolderTextBox().Text = AppConfig.ExtraText
         End If
 
 
@@ -53,14 +53,14 @@ Partial Public Class OptionsForm
             GetTabControl02().TabPages.Remove(GetTabPage11())
             GetTabControl02().TabPages.Remove(GetHeaderFooterTabPage())
             GetTabControl02().TabPages.Remove(GetTabPage13())
-            GetTabControl02().TabPages.Remove(GetUgTabPage())
+            GetTabControl02().TabPages.Remove(GetOutputFolderTabPage())
 
             ' If neither mode is saved, both radio buttons stay unchecked, and OK will reject the
             ' page.
             If AppConfig.ProcessModeOne = True Then
-                GetModeOneRadioButton().Checked = True
+                GetAcceptChangesRadio().Checked = True
             ElseIf AppConfig.ProcessModeTwo = True Then
-                GetModeTwoRadioButton().Checked = True
+                GetRejectChangesRadio().Checked = True
             End If
         End If
 
@@ -70,7 +70,7 @@ Partial Public Class OptionsForm
             GetTabControl02().TabPages.Remove(GetTabPage11())
             GetTabControl02().TabPages.Remove(GetHeaderFooterTabPage())
             GetTabControl02().TabPages.Remove(GetTabPage13())
-            GetTabControl02().TabPages.Remove(GetUgTabPage())
+            GetTabControl02().TabPages.Remove(GetOutputFolderTabPage())
 
 
 
@@ -82,7 +82,7 @@ Partial Public Class OptionsForm
             Else
                 AppConfig.RemoveHeaderImages = False
                 AppConfig.RemoveFooterImages = False
-                GetChkRmvHeaderImage().Visible = False
+                GetChkRmvHeaderImg().Visible = False
                 GetChkRmvFooterImg().Visible = False
             End If
 
@@ -101,7 +101,7 @@ Partial Public Class OptionsForm
             Else
                 AppConfig.RemoveHeaderText = False
                 AppConfig.RemoveFooterText = False
-                GetChkRmvHeaderText().Visible = False
+                GetChkRmvHeaderTxt().Visible = False
                 GetChkRmvFooterTxt().Visible = False
             End If
 
@@ -116,7 +116,7 @@ Partial Public Class OptionsForm
             End If
 
             If AppConfig.RemoveHeaderImages = True Then
-                GetChkRmvHeaderImage().Checked = True
+                GetChkRmvHeaderImg().Checked = True
             End If
 
             If AppConfig.RemoveFooterImages = True Then
@@ -124,7 +124,7 @@ Partial Public Class OptionsForm
             End If
 
             If AppConfig.RemoveHeaderText = True Then
-                GetChkRmvHeaderText().Checked = True
+                GetChkRmvHeaderTxt().Checked = True
             End If
 
             If AppConfig.RemoveFooterText = True Then
@@ -156,13 +156,13 @@ Partial Public Class OptionsForm
             GetTabControl02().TabPages.Remove(GetTabPage11())
             GetTabControl02().TabPages.Remove(GetHeaderFooterTabPage())
             GetTabControl02().TabPages.Remove(GetTabPage13())
-            GetTabControl02().TabPages.Remove(GetUgTabPage())
+            GetTabControl02().TabPages.Remove(GetOutputFolderTabPage())
 
-            GetTtNumericUpDown().Text = AppConfig.PageValue1.ToString
-            GetSecondValueNumericUpDown().Text = AppConfig.PageValue2.ToString
-            GetThirdValueNumericUpDown().Text = AppConfig.PageValue3.ToString
-            GetFourthValueNumericUpDown().Text = AppConfig.PageValue4.ToString
-            GetTuNumericUpDown().Text = AppConfig.PageValue5.ToString
+            GetTopNumeric().Text = AppConfig.PageValue1.ToString
+            GetBottomNumeric().Text = AppConfig.PageValue2.ToString
+            GetLeftNumeric().Text = AppConfig.PageValue3.ToString
+            GetRightNumeric().Text = AppConfig.PageValue4.ToString
+            GetGutterNumeric().Text = AppConfig.PageValue5.ToString
             If AppConfig.UseSecondUnit = True Then
                 GetComboBox45().SelectedIndex = 1
             Else
@@ -174,8 +174,8 @@ Partial Public Class OptionsForm
             ' The saved dimensions are applied after the paper size, so they overwrite any size
             ' defaults. A PageHeight of 0 means no saved dimensions, and the shown values stay.
             If AppConfig.PageHeight <> 0 Then
-                GetTyNumericUpDown().Text = AppConfig.PageHeight.ToString
-                GetTzNumericUpDown().Text = AppConfig.PageWidth.ToString
+                GetHeightNumeric().Text = AppConfig.PageHeight.ToString
+                GetWidthNumeric().Text = AppConfig.PageWidth.ToString
             End If
 
 
@@ -194,21 +194,21 @@ Partial Public Class OptionsForm
             GetComboBox21().SelectedIndex = AppConfig.Selection3
             GetComboBox23().SelectedIndex = AppConfig.Selection4
             GetComboBox49().SelectedIndex = AppConfig.Selection5
-            GetTeComboBox().SelectedIndex = AppConfig.Selection6
+            GetVerticalComboBox().SelectedIndex = AppConfig.Selection6
 
             If AppConfig.OptionFlag1 = True Then
-                GetTaCheckBox().Checked = True
+                GetFirstFlagCheck().Checked = True
             End If
 
 
             If AppConfig.OptionFlag2 = True Then
-                GetSecondFlagCheckBox().Checked = True
+                GetSecondFlagCheck().Checked = True
             End If
             If AppConfig.OptionFlag3 = True Then
-                GetUcCheckBox().Checked = True
+                GetSuppressCheck().Checked = True
             End If
-            GetUaNumericUpDown().Text = AppConfig.ExtraValue1.ToString
-            GetUbNumericUpDown().Text = AppConfig.ExtraValue2.ToString
+            GetHeaderNumeric().Text = AppConfig.ExtraValue1.ToString
+            GetFooterNumeric().Text = AppConfig.ExtraValue2.ToString
 
         End If
 
@@ -218,7 +218,7 @@ Partial Public Class OptionsForm
             GetTabControl02().TabPages.Remove(GetTabPage06())
             GetTabControl02().TabPages.Remove(GetHeaderFooterTabPage())
             GetTabControl02().TabPages.Remove(GetTabPage13())
-            GetTabControl02().TabPages.Remove(GetUgTabPage())
+            GetTabControl02().TabPages.Remove(GetOutputFolderTabPage())
 
             If AppConfig.SeparateByPage = True Then
                 GetRbSapByPage().Checked = True
@@ -226,7 +226,7 @@ Partial Public Class OptionsForm
                 GetRbSepBySection().Checked = True
             End If
 
-            GetSeparatorTextBox().Text = AppConfig.SeparatorText
+            GetTxtSuffix().Text = AppConfig.SeparatorText
 
         End If
 
@@ -236,7 +236,7 @@ Partial Public Class OptionsForm
             GetTabControl02().TabPages.Remove(GetTabPage06())
             GetTabControl02().TabPages.Remove(GetTabPage11())
             GetTabControl02().TabPages.Remove(GetTabPage13())
-            GetTabControl02().TabPages.Remove(GetUgTabPage())
+            GetTabControl02().TabPages.Remove(GetOutputFolderTabPage())
 
             If AppConfig.RemoveHeaders = True Then
                 GetRbRmvHeader().Checked = True
@@ -255,7 +255,7 @@ Partial Public Class OptionsForm
             GetTabControl02().TabPages.Remove(GetTabPage06())
             GetTabControl02().TabPages.Remove(GetTabPage11())
             GetTabControl02().TabPages.Remove(GetHeaderFooterTabPage())
-            GetTabControl02().TabPages.Remove(GetUgTabPage())
+            GetTabControl02().TabPages.Remove(GetOutputFolderTabPage())
 
             GetTxtMerge().Text = AppConfig.MergeText
             GetChkMergeWithBreak().Checked = AppConfig.MergeWithBreak
@@ -274,7 +274,7 @@ Partial Public Class OptionsForm
     ''' Only the cancel flag is written here. AppConfig changes already made by the CheckedChanged
     ''' handlers stay in place.
     ''' </summary>
-    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _secondButton.Click
+    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cancelButton.Click
         AppConfig.Cancelled = True
         Close()
     End Sub
@@ -283,16 +283,16 @@ Partial Public Class OptionsForm
     ''' Cancelled is cleared before validation. An early Return leaves the dialog open with
     ''' Cancelled already False and any earlier page values already written.
     ''' </summary>
-    Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _firstButton.Click
+    Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _okButton.Click
         AppConfig.Cancelled = False
 
         ' If neither radio is checked, the saved mode flags are left as they were. The check below
         ' then reports only when both saved flags are False.
         If GetTabControl02().SelectedTab.Name = StringTable.GetText118 Then
-            If GetModeOneRadioButton().Checked = True Then
+            If GetAcceptChangesRadio().Checked = True Then
                 AppConfig.ProcessModeOne = True
                 AppConfig.ProcessModeTwo = False
-            ElseIf GetModeTwoRadioButton().Checked = True Then
+            ElseIf GetRejectChangesRadio().Checked = True Then
                 AppConfig.ProcessModeTwo = True
                 AppConfig.ProcessModeOne = False
             End If
@@ -308,7 +308,7 @@ Partial Public Class OptionsForm
             ' Sub-flags are written only while their category is on. When it is off, they keep
             ' their values here. Clearing them is done in Load and in the CheckedChanged handlers.
             If GetCheckBox1().Checked = True Then
-                If GetChkRmvHeaderImage().Checked = True Then
+                If GetChkRmvHeaderImg().Checked = True Then
                     AppConfig.RemoveHeaderImages = True
                 Else
                     AppConfig.RemoveHeaderImages = False
@@ -326,7 +326,7 @@ Partial Public Class OptionsForm
 
 
             If GetCheckBox2().Checked = True Then
-                If GetChkRmvHeaderText().Checked = True Then
+                If GetChkRmvHeaderTxt().Checked = True Then
                     AppConfig.RemoveHeaderText = True
                 Else
                     AppConfig.RemoveHeaderText = False
@@ -383,12 +383,12 @@ Partial Public Class OptionsForm
         End If
 
         If GetTabControl02().SelectedTab.Name = StringTable.GetText120 Then
-            AppConfig.PageValue1 = Convert.ToDouble(GetTtNumericUpDown().Text)
-            AppConfig.PageValue2 = Convert.ToDouble(GetSecondValueNumericUpDown().Text)
+            AppConfig.PageValue1 = Convert.ToDouble(GetTopNumeric().Text)
+            AppConfig.PageValue2 = Convert.ToDouble(GetBottomNumeric().Text)
 
-            AppConfig.PageValue3 = Convert.ToDouble(GetThirdValueNumericUpDown().Text)
-            AppConfig.PageValue4 = Convert.ToDouble(GetFourthValueNumericUpDown().Text)
-            AppConfig.PageValue5 = Convert.ToDouble(GetTuNumericUpDown().Text)
+            AppConfig.PageValue3 = Convert.ToDouble(GetLeftNumeric().Text)
+            AppConfig.PageValue4 = Convert.ToDouble(GetRightNumeric().Text)
+            AppConfig.PageValue5 = Convert.ToDouble(GetGutterNumeric().Text)
             ' Index 1 selects the second unit. Any other index, including -1, selects the first.
             If GetComboBox45().SelectedIndex = 1 Then
                 AppConfig.UseSecondUnit = True
@@ -399,9 +399,8 @@ Partial Public Class OptionsForm
             End If
 
 
-            ' Ty is height and Tz is width, matching PaperSize_SelectedIndexChanged.
-            AppConfig.PageHeight = Convert.ToDouble(GetTyNumericUpDown().Text)
-            AppConfig.PageWidth = Convert.ToDouble(GetTzNumericUpDown().Text)
+            AppConfig.PageHeight = Convert.ToDouble(GetHeightNumeric().Text)
+            AppConfig.PageWidth = Convert.ToDouble(GetWidthNumeric().Text)
             AppConfig.PaperSizeIndex = GetComboBox25().SelectedIndex
 
             AppConfig.Selection1 = GetComboBox35().SelectedIndex
@@ -409,30 +408,30 @@ Partial Public Class OptionsForm
             AppConfig.Selection3 = GetComboBox21().SelectedIndex
             AppConfig.Selection4 = GetComboBox23().SelectedIndex
             AppConfig.Selection5 = GetComboBox49().SelectedIndex
-            AppConfig.Selection6 = GetTeComboBox().SelectedIndex
+            AppConfig.Selection6 = GetVerticalComboBox().SelectedIndex
 
 
-            If GetTaCheckBox().Checked = True Then
+            If GetFirstFlagCheck().Checked = True Then
                 AppConfig.OptionFlag1 = True
             Else
                 AppConfig.OptionFlag1 = False
             End If
 
 
-            If GetSecondFlagCheckBox().Checked = True Then
+            If GetSecondFlagCheck().Checked = True Then
                 AppConfig.OptionFlag2 = True
             Else
                 AppConfig.OptionFlag2 = False
             End If
 
-            If GetUcCheckBox().Checked = True Then
+            If GetSuppressCheck().Checked = True Then
                 AppConfig.OptionFlag3 = True
             Else
                 AppConfig.OptionFlag3 = False
             End If
 
-            AppConfig.ExtraValue1 = Convert.ToDouble(GetUaNumericUpDown().Text)
-            AppConfig.ExtraValue2 = Convert.ToDouble(GetUbNumericUpDown().Text)
+            AppConfig.ExtraValue1 = Convert.ToDouble(GetHeaderNumeric().Text)
+            AppConfig.ExtraValue2 = Convert.ToDouble(GetFooterNumeric().Text)
 
             ' Anything other than RadioButton38 checked is stored as landscape.
             If GetRadioButton38().Checked = True Then
@@ -454,7 +453,7 @@ Partial Public Class OptionsForm
                 AppConfig.SeparateBySection = True
             End If
 
-            AppConfig.SeparatorText = GetSeparatorTextBox().Text
+            AppConfig.SeparatorText = GetTxtSuffix().Text
 
         End If
 
@@ -495,10 +494,10 @@ Partial Public Class OptionsForm
         End If
 
         If GetTabControl02().SelectedTab.Name = StringTable.GetText559 Then
-            AppConfig.ExtraOptionA = GetUuCheckBox().Checked
-            AppConfig.ExtraOptionB = GetUqCheckBox().Checked
-            AppConfig.ExtraOptionC = GetExtraOptionCheckBox().Checked
-            AppConfig.ExtraText = GetUtTextBox().Text
+            AppConfig.ExtraOptionA = GetTargetFolderCheck().Checked
+            AppConfig.ExtraOptionB = GetOverwriteCheck().Checked
+            AppConfig.ExtraOptionC = GetSameFolderCheck().Checked
+            AppConfig.ExtraText = GetTargetFolderTextBox().Text
         End If
 
         ' Stored on every page, after all page validation has passed.
@@ -513,7 +512,7 @@ Partial Public Class OptionsForm
     End Sub
 
     ''' <summary>
-    ''' Fills portrait width (Tz) and height (Ty) for the chosen paper size, in inches for the named
+    ''' Fills portrait width and height for the chosen paper size, in inches for the named
     ''' sizes, e.g. Letter gives 8.5 × 11 and A4 gives 8.27 × 11.69. An index above 17 or -1 leaves
     ''' both boxes unchanged.
     ''' </summary>
@@ -526,95 +525,95 @@ Partial Public Class OptionsForm
 
                 ' Double values are assigned to Text by implicit conversion in the current
                 ' culture, e.g. 8.5 shows as "8,5" where the decimal separator is a comma.
-                GetTzNumericUpDown().Text = 8.5
+                GetWidthNumeric().Text = 8.5
 
-                GetTyNumericUpDown().Text = 11
+                GetHeightNumeric().Text = 11
 
             Case 1 'Tabloid
 
-                GetTzNumericUpDown().Text = 11
-                GetTyNumericUpDown().Text = 17
+                GetWidthNumeric().Text = 11
+                GetHeightNumeric().Text = 17
 
             Case 2 'Ledger
 
                 ' Ledger is already written wide: width 17 and height 11.
-                GetTzNumericUpDown().Text = 17
-                GetTyNumericUpDown().Text = 11
+                GetWidthNumeric().Text = 17
+                GetHeightNumeric().Text = 11
 
             Case 3 'Legal
 
-                GetTzNumericUpDown().Text = 8.5
-                GetTyNumericUpDown().Text = 14
+                GetWidthNumeric().Text = 8.5
+                GetHeightNumeric().Text = 14
 
             Case 4 'Statement
 
-                GetTzNumericUpDown().Text = 7.25
-                GetTyNumericUpDown().Text = 10.5
+                GetWidthNumeric().Text = 7.25
+                GetHeightNumeric().Text = 10.5
 
             Case 5 'A3
 
-                GetTzNumericUpDown().Text = 11.69
-                GetTyNumericUpDown().Text = 16.54
+                GetWidthNumeric().Text = 11.69
+                GetHeightNumeric().Text = 16.54
 
             Case 6 'A4
 
-                GetTzNumericUpDown().Text = 8.27
-                GetTyNumericUpDown().Text = 11.69
+                GetWidthNumeric().Text = 8.27
+                GetHeightNumeric().Text = 11.69
 
             Case 7
 
-                GetTzNumericUpDown().Text = 11
-                GetTyNumericUpDown().Text = 17
+                GetWidthNumeric().Text = 11
+                GetHeightNumeric().Text = 17
 
             Case 8
 
-                GetTzNumericUpDown().Text = 6.5
-                GetTyNumericUpDown().Text = 5.18
+                GetWidthNumeric().Text = 6.5
+                GetHeightNumeric().Text = 5.18
 
             Case 9
 
-                GetTzNumericUpDown().Text = 9
-                GetTyNumericUpDown().Text = 12
+                GetWidthNumeric().Text = 9
+                GetHeightNumeric().Text = 12
 
             Case 10
 
-                GetTzNumericUpDown().Text = 12
-                GetTyNumericUpDown().Text = 18
+                GetWidthNumeric().Text = 12
+                GetHeightNumeric().Text = 18
 
             Case 11
 
-                GetTzNumericUpDown().Text = 6.93
-                GetTyNumericUpDown().Text = 9.85
+                GetWidthNumeric().Text = 6.93
+                GetHeightNumeric().Text = 9.85
 
             Case 12
 
-                GetTzNumericUpDown().Text = 9.85
-                GetTyNumericUpDown().Text = 13.9
+                GetWidthNumeric().Text = 9.85
+                GetHeightNumeric().Text = 13.9
 
             Case 13
 
-                GetTzNumericUpDown().Text = 6.38
-                GetTyNumericUpDown().Text = 9.01
+                GetWidthNumeric().Text = 6.38
+                GetHeightNumeric().Text = 9.01
 
             Case 14
 
-                GetTzNumericUpDown().Text = 10.12
-                GetTyNumericUpDown().Text = 14.33
+                GetWidthNumeric().Text = 10.12
+                GetHeightNumeric().Text = 14.33
 
             Case 15
 
-                GetTzNumericUpDown().Text = 14.33
-                GetTyNumericUpDown().Text = 20.28
+                GetWidthNumeric().Text = 14.33
+                GetHeightNumeric().Text = 20.28
 
             Case 16 'Executive
 
-                GetTzNumericUpDown().Text = 7.5
-                GetTyNumericUpDown().Text = 10
+                GetWidthNumeric().Text = 7.5
+                GetHeightNumeric().Text = 10
 
             Case 17 'Folio
 
-                GetTzNumericUpDown().Text = 8.5
-                GetTyNumericUpDown().Text = 13
+                GetWidthNumeric().Text = 8.5
+                GetHeightNumeric().Text = 13
 
         End Select
 
@@ -638,12 +637,12 @@ Partial Public Class OptionsForm
     ''' </summary>
     Private Sub ImagesCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox1.CheckedChanged
         If GetCheckBox1().Checked = True Then
-            GetChkRmvHeaderImage().Visible = True
+            GetChkRmvHeaderImg().Visible = True
             GetChkRmvFooterImg().Visible = True
         Else
-            GetChkRmvHeaderImage().Visible = False
+            GetChkRmvHeaderImg().Visible = False
             GetChkRmvFooterImg().Visible = False
-            GetChkRmvHeaderImage().Checked = False
+            GetChkRmvHeaderImg().Checked = False
             GetChkRmvFooterImg().Checked = False
             AppConfig.RemoveHeaderImages = False
             AppConfig.RemoveFooterImages = False
@@ -655,12 +654,12 @@ Partial Public Class OptionsForm
     ''' </summary>
     Private Sub TextCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox2.CheckedChanged
         If GetCheckBox2().Checked = True Then
-            GetChkRmvHeaderText().Visible = True
+            GetChkRmvHeaderTxt().Visible = True
             GetChkRmvFooterTxt().Visible = True
         Else
-            GetChkRmvHeaderText().Visible = False
+            GetChkRmvHeaderTxt().Visible = False
             GetChkRmvFooterTxt().Visible = False
-            GetChkRmvHeaderText().Checked = False
+            GetChkRmvHeaderTxt().Checked = False
             GetChkRmvFooterTxt().Checked = False
             AppConfig.RemoveHeaderText = False
             AppConfig.RemoveFooterText = False
@@ -688,7 +687,7 @@ Partial Public Class OptionsForm
     ''' Same rule as for images, applied to CheckBox28/CheckBox29 and the header/footer "other"
     ''' flags.
     ''' </summary>
-    Private Sub OtherCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _extraOptionCheck4.CheckedChanged
+    Private Sub OtherCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox05.CheckedChanged
         If GetCheckBox05().Checked = True Then
             GetCheckBox28().Visible = True
             GetCheckBox29().Visible = True

@@ -14,7 +14,7 @@ Public Class OptionsFormTests
     End Sub
 
     Private Sub ClickOk()
-        _dialog.GetUeButton().PerformClick()
+        _dialog.GetOkButton().PerformClick()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -36,7 +36,7 @@ Public Class OptionsFormTests
     End Sub
 
     Private Function Margins() As Decimal()
-        Return {_dialog.GetTtNumericUpDown().Value, _dialog.GetTxNumericUpDown().Value, _dialog.GetTvNumericUpDown().Value, _dialog.GetTwNumericUpDown().Value}
+        Return {_dialog.GetTopNumeric().Value, _dialog.GetBottomNumeric().Value, _dialog.GetLeftNumeric().Value, _dialog.GetRightNumeric().Value}
     End Function
 
     <Fact>
@@ -45,8 +45,8 @@ Public Class OptionsFormTests
         AppConfig.ProcessModeTwo = True
         Open(0)
         Assert.Equal({"GetText118"}, _dialog.GetTabControl02().TabPages.Cast(Of TabPage)().Select(Function(p) p.Name).ToArray())
-        Assert.True(_dialog.GetModeTwoRadioButton().Checked)
-        _dialog.GetModeOneRadioButton().Checked = True
+        Assert.True(_dialog.GetRejectChangesRadio().Checked)
+        _dialog.GetAcceptChangesRadio().Checked = True
         ClickOk()
         Assert.True(AppConfig.ProcessModeOne)
         Assert.False(AppConfig.ProcessModeTwo)
@@ -71,7 +71,7 @@ Public Class OptionsFormTests
         AppConfig.RemoveHeadersAndFooters = False
         AppConfig.MergeText = Nothing
         Open(page)
-        _dialog.GetAcceptChangesRb().Checked = False
+        _dialog.GetAcceptChangesRadio().Checked = False
         Using answer As New DialogAnswer(DialogResult.OK)
             ClickOk()
             Assert.NotNull(answer.Dialog)
@@ -89,8 +89,8 @@ Public Class OptionsFormTests
         AppConfig.RemoveOther = False
         Open(1)
         Assert.True(_dialog.GetCheckBox1().Checked)
-        Assert.True(_dialog.GetChkRmvHeaderImage().Checked)
-        Assert.False(_dialog.GetChkRmvHeaderText().Visible)
+        Assert.True(_dialog.GetChkRmvHeaderImg().Checked)
+        Assert.False(_dialog.GetChkRmvHeaderTxt().Visible)
         _dialog.GetCheckBox2().Checked = True
         Assert.True(_dialog.GetChkRmvFooterTxt().Visible)
         _dialog.GetChkRmvFooterTxt().Checked = True
@@ -116,7 +116,7 @@ Public Class OptionsFormTests
         AppConfig.RemoveHeaderOther = True
         AppConfig.RemoveFooterOther = True
         Open(1)
-        Dim boxes As CheckBox() = {_dialog.GetChkRmvHeaderImage(), _dialog.GetChkRmvFooterImg(), _dialog.GetChkRmvHeaderText(), _dialog.GetChkRmvFooterTxt(),
+        Dim boxes As CheckBox() = {_dialog.GetChkRmvHeaderImg(), _dialog.GetChkRmvFooterImg(), _dialog.GetChkRmvHeaderTxt(), _dialog.GetChkRmvFooterTxt(),
                                    _dialog.GetChkRmvHeaderDrObj(), _dialog.GetChkRmvFooterDrObj(), _dialog.GetCheckBox28(), _dialog.GetCheckBox29()}
         Assert.All(boxes, Sub(box) Assert.True(box.Visible AndAlso box.Checked))
         For Each category As CheckBox In {_dialog.GetCheckBox1(), _dialog.GetCheckBox2(), _dialog.GetCheckBox3(), _dialog.GetCheckBox05()}
@@ -134,12 +134,12 @@ Public Class OptionsFormTests
         AppConfig.OptionFlag3 = True
         Open(2)
         Assert.Equal({1D, 2D, 3D, 4D}, Margins())
-        Assert.Equal({8.5D, 11D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
+        Assert.Equal({8.5D, 11D}, {_dialog.GetWidthNumeric().Value, _dialog.GetHeightNumeric().Value})
         _dialog.GetComboBox25().SelectedIndex = 17
-        _dialog.GetTvNumericUpDown().Value = 1.5D
+        _dialog.GetLeftNumeric().Value = 1.5D
         _dialog.GetComboBox21().SelectedIndex = 2
         _dialog.GetComboBox49().SelectedIndex = 1
-        _dialog.GetTaCheckBox().Checked = True
+        _dialog.GetFirstFlagCheck().Checked = True
         ClickOk()
         Assert.Equal({1.0, 2.0, 1.5, 4.0, 0.5}, {AppConfig.PageValue1, AppConfig.PageValue2, AppConfig.PageValue3, AppConfig.PageValue4, AppConfig.PageValue5})
         Assert.Equal({8.5, 13.0}, {AppConfig.PageWidth, AppConfig.PageHeight})
@@ -154,10 +154,10 @@ Public Class OptionsFormTests
         _dialog.GetRadioButton39().Checked = True
         ' Top takes left, left takes bottom, bottom takes right, right takes top.
         Assert.Equal({3D, 4D, 2D, 1D}, Margins())
-        Assert.Equal({11D, 8.5D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
+        Assert.Equal({11D, 8.5D}, {_dialog.GetWidthNumeric().Value, _dialog.GetHeightNumeric().Value})
         _dialog.GetRadioButton38().Checked = True
         Assert.Equal({1D, 2D, 3D, 4D}, Margins())
-        Assert.Equal({8.5D, 11D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
+        Assert.Equal({8.5D, 11D}, {_dialog.GetWidthNumeric().Value, _dialog.GetHeightNumeric().Value})
     End Sub
 
     <Fact>
@@ -168,7 +168,7 @@ Public Class OptionsFormTests
         Open(2)
         _dialog.GetComboBox25().SelectedIndex = 1
         _dialog.GetRadioButton39().Checked = True
-        Assert.Equal({17D, 11D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
+        Assert.Equal({17D, 11D}, {_dialog.GetWidthNumeric().Value, _dialog.GetHeightNumeric().Value})
         _dialog.Dispose()
         AppConfig.PaperSizeIndex = 3
         AppConfig.PageHeight = 8.5
@@ -177,7 +177,7 @@ Public Class OptionsFormTests
         AppConfig.Landscape = True
         Open(2)
         _dialog.GetRadioButton38().Checked = True
-        Assert.Equal({8.5D, 14D}, {_dialog.GetTzNumericUpDown().Value, _dialog.GetTyNumericUpDown().Value})
+        Assert.Equal({8.5D, 14D}, {_dialog.GetWidthNumeric().Value, _dialog.GetHeightNumeric().Value})
         ClickOk()
         Assert.Equal({8.5, 14.0}, {AppConfig.PageWidth, AppConfig.PageHeight})
     End Sub
@@ -219,7 +219,7 @@ Public Class OptionsFormTests
         AppConfig.StartConversion = False
         Open(3)
         Assert.True(_dialog.GetRbSapByPage().Checked)
-        Assert.Equal("-", _dialog.GetSeparatorTextBox().Text)
+        Assert.Equal("-", _dialog.GetTxtSuffix().Text)
         Assert.False(_dialog.GetChkStartConversion().Checked)
         _dialog.GetRbSepBySection().Checked = True
         Assert.False(_dialog.GetRbSapByPage().Checked)
@@ -264,16 +264,16 @@ Public Class OptionsFormTests
         AppConfig.ExtraOptionC = False
         AppConfig.ExtraText = "old"
         Open(6)
-        Assert.Equal("old", _dialog.GetUtTextBox().Text)
+        Assert.Equal("old", _dialog.GetTargetFolderTextBox().Text)
         Dim root As String = MakeFolder("a.docx")
-        _dialog.GetFolderBrowserDialog1().SelectedPath = root
+        _dialog.GetFolderBrowser().SelectedPath = root
         Using answer As New DialogAnswer(DialogResult.OK)
-            _dialog.GetUsButton().PerformClick()
+            _dialog.GetTargetFolderButton().PerformClick()
         End Using
-        Assert.Equal(root, _dialog.GetUtTextBox().Text)
-        _dialog.GetUuCheckBox().Checked = False
-        Assert.True(_dialog.GetUrCheckBox().Checked)
-        Assert.False(_dialog.GetUtTextBox().Enabled OrElse _dialog.GetUsButton().Enabled OrElse _dialog.GetUqCheckBox().Enabled)
+        Assert.Equal(root, _dialog.GetTargetFolderTextBox().Text)
+        _dialog.GetTargetFolderCheck().Checked = False
+        Assert.True(_dialog.GetSameFolderCheck().Checked)
+        Assert.False(_dialog.GetTargetFolderTextBox().Enabled OrElse _dialog.GetTargetFolderButton().Enabled OrElse _dialog.GetOverwriteCheck().Enabled)
         ClickOk()
         Assert.Equal({False, False, True}, {AppConfig.ExtraOptionA, AppConfig.ExtraOptionB, AppConfig.ExtraOptionC})
         Assert.Equal(root, AppConfig.ExtraText)
@@ -283,7 +283,7 @@ Public Class OptionsFormTests
     Public Sub CancelStoresCancelledAndCloses()
         AppConfig.Cancelled = False
         Open(3)
-        _dialog.GetUfButton().PerformClick()
+        _dialog.GetCancelButton().PerformClick()
         Assert.True(AppConfig.Cancelled)
         Assert.False(_dialog.Visible)
     End Sub

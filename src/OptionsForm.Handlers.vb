@@ -108,18 +108,18 @@ Partial Public Class OptionsForm
             TakePageSizeFromText()
             ' Each NumericUpDown must accept the incoming value within its Minimum and Maximum, or
             ' setting Value throws.
-            Dim d1 As Double = Convert.ToDouble(GetWidthNumeric.Value)
+            Dim oldWidth As Decimal = GetWidthNumeric.Value
             GetWidthNumeric.Value = GetHeightNumeric.Value
-            GetHeightNumeric.Value = d1
+            GetHeightNumeric.Value = oldWidth
         End If
 
         If GetRadioButton39.Checked Then
             ' Rotates the margins: top, left, bottom and right holding 1, 2, 3, 4 become 2, 3, 4, 1.
-            Dim d4 As Double = Convert.ToDouble(GetTopNumeric.Value)
+            Dim oldTop As Decimal = GetTopNumeric.Value
             GetTopNumeric.Value = GetLeftNumeric.Value
             GetLeftNumeric.Value = GetBottomNumeric.Value
             GetBottomNumeric.Value = GetRightNumeric.Value
-            GetRightNumeric.Value = d4
+            GetRightNumeric.Value = oldTop
         End If
 
         If GetRadioButton39.Checked And GetComboBox35.SelectedIndex = 2 Then
@@ -159,16 +159,16 @@ Partial Public Class OptionsForm
         If GetRadioButton38.Checked Then
             ' Exact inverse of the forward rotation and the width and height swap: 2, 3, 4, 1 returns
             ' to 1, 2, 3, 4.
-            Dim d2 As Double = Convert.ToDouble(GetRightNumeric.Value)
+            Dim oldRight As Decimal = GetRightNumeric.Value
             GetRightNumeric.Value = GetBottomNumeric.Value
             GetBottomNumeric.Value = GetLeftNumeric.Value
             GetLeftNumeric.Value = GetTopNumeric.Value
-            GetTopNumeric.Value = d2
+            GetTopNumeric.Value = oldRight
 
             TakePageSizeFromText()
-            Dim d1 As Double = Convert.ToDouble(GetWidthNumeric.Value)
+            Dim oldWidth As Decimal = GetWidthNumeric.Value
             GetWidthNumeric.Value = GetHeightNumeric.Value
-            GetHeightNumeric.Value = d1
+            GetHeightNumeric.Value = oldWidth
 
         End If
     End Sub

@@ -32,7 +32,7 @@ Friend NotInheritable Class DialogAnswer
 End Class
 
 ''' <summary>
-''' Reaches the private members and protected event raisers that the jobs run through.
+''' Reaches the private members and protected event raisers that the tests run through.
 ''' </summary>
 Friend Module TestSupport
     Private Const AnyInstance As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic

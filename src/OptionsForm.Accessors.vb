@@ -451,11 +451,11 @@ Partial Class OptionsForm
         _label26 = value
     End Sub
 
-    Friend Function GetComboBox25() As ComboBox
-        Return _pageTypeComboBox
+    Friend Function GetPaperSizeComboBox() As ComboBox
+        Return _paperSizeComboBox
     End Function
-    Friend Sub SetComboBox25(ByVal value As ComboBox)
-        _pageTypeComboBox = value
+    Friend Sub SetPaperSizeComboBox(ByVal value As ComboBox)
+        _paperSizeComboBox = value
     End Sub
 
     Friend Function GetLabel24() As Label

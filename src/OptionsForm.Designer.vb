@@ -29,7 +29,7 @@ Partial Class OptionsForm
     Friend WithEvents _eleventhLabel As System.Windows.Forms.Label
     Friend WithEvents _otherPageComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents _twelfthLabel As System.Windows.Forms.Label
-    Friend WithEvents _pageTypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents _paperSizeComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents _thirteenthLabel As System.Windows.Forms.Label
     Friend WithEvents _fourteenthLabel As System.Windows.Forms.Label
     Friend WithEvents _removeHyperlinksCheck As System.Windows.Forms.CheckBox
@@ -142,5 +142,4 @@ Partial Class OptionsForm
     Private WithEvents _headerNumeric As NumericUpDown
     Private WithEvents _footerNumeric As NumericUpDown
     Private _isLoaded As Boolean
-    Private _pageCounter As Integer
 End Class

@@ -69,7 +69,7 @@ Partial Public Class OptionsForm
         SetWidthNumeric(New NumericUpDown())
         SetLabel27(New Label())
         SetLabel26(New Label())
-        SetComboBox25(New ComboBox())
+        SetPaperSizeComboBox(New ComboBox())
         SetLabel24(New Label())
         SetTabPage10(New TabPage())
         SetGroupBox47(New GroupBox())
@@ -951,7 +951,7 @@ Partial Public Class OptionsForm
             .Controls.Add(GetWidthNumeric())
             .Controls.Add(GetLabel272())
             .Controls.Add(GetLabel262())
-            .Controls.Add(GetComboBox25())
+            .Controls.Add(GetPaperSizeComboBox())
             .Controls.Add(GetLabel24())
             .Font = New Font(StringTable.GetText162(), 9.75!)
             .Location = New Point(7, 14)
@@ -1012,7 +1012,7 @@ Partial Public Class OptionsForm
             .Text = StringTable.GetText477()
         End With
 
-        With GetComboBox25()
+        With GetPaperSizeComboBox()
             .DropDownStyle = ComboBoxStyle.DropDownList
             .Font = New Font(StringTable.GetText162(), 9.5!)
             .FormattingEnabled = True

@@ -170,7 +170,7 @@ Partial Public Class OptionsForm
             End If
             ' Setting SelectedIndex outside -1 to Items.Count - 1 throws
             ' ArgumentOutOfRangeException, so a saved index must fit the combo's items.
-            GetComboBox25().SelectedIndex = AppConfig.PaperSizeIndex
+            GetPaperSizeComboBox().SelectedIndex = AppConfig.PaperSizeIndex
             ' The saved dimensions are applied after the paper size, so they overwrite any size
             ' defaults. A PageHeight of 0 means no saved dimensions, and the shown values stay.
             If AppConfig.PageHeight <> 0 Then
@@ -401,7 +401,7 @@ Partial Public Class OptionsForm
 
             AppConfig.PageHeight = Convert.ToDouble(GetHeightNumeric().Text)
             AppConfig.PageWidth = Convert.ToDouble(GetWidthNumeric().Text)
-            AppConfig.PaperSizeIndex = GetComboBox25().SelectedIndex
+            AppConfig.PaperSizeIndex = GetPaperSizeComboBox().SelectedIndex
 
             AppConfig.Selection1 = GetComboBox35().SelectedIndex
             AppConfig.Selection2 = GetComboBox37().SelectedIndex
@@ -516,11 +516,9 @@ Partial Public Class OptionsForm
     ''' sizes, e.g. Letter gives 8.5 × 11 and A4 gives 8.27 × 11.69. An index above 17 or -1 leaves
     ''' both boxes unchanged.
     ''' </summary>
-    Private Sub PaperSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _pageTypeComboBox.SelectedIndexChanged
+    Private Sub PaperSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _paperSizeComboBox.SelectedIndexChanged
 
-        _pageCounter = GetComboBox25().SelectedIndex
-
-        Select Case _pageCounter
+        Select Case GetPaperSizeComboBox().SelectedIndex
             Case 0 'Letter
 
                 ' Double values are assigned to Text by implicit conversion in the current

@@ -135,7 +135,7 @@ Public Class OptionsFormTests
         Open(2)
         Assert.Equal({1D, 2D, 3D, 4D}, Margins())
         Assert.Equal({8.5D, 11D}, {_dialog.GetWidthNumeric().Value, _dialog.GetHeightNumeric().Value})
-        _dialog.GetComboBox25().SelectedIndex = 17
+        _dialog.GetPaperSizeComboBox().SelectedIndex = 17
         _dialog.GetLeftNumeric().Value = 1.5D
         _dialog.GetComboBox21().SelectedIndex = 2
         _dialog.GetComboBox49().SelectedIndex = 1
@@ -166,7 +166,7 @@ Public Class OptionsFormTests
         AppConfig.PageHeight = 11
         AppConfig.PageWidth = 8.5
         Open(2)
-        _dialog.GetComboBox25().SelectedIndex = 1
+        _dialog.GetPaperSizeComboBox().SelectedIndex = 1
         _dialog.GetRadioButton39().Checked = True
         Assert.Equal({17D, 11D}, {_dialog.GetWidthNumeric().Value, _dialog.GetHeightNumeric().Value})
         _dialog.Dispose()
